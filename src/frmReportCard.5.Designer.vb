@@ -1,0 +1,4 @@
+Partial Class frmReportCard
+    Inherits System.Windows.Forms.Form
+
+End Class
