@@ -9,7 +9,7 @@ Partial Public Class frmReportCard
     ''' writes the subject subtotals, the overall figure, the comment text and the grey or black
     ''' colouring. Any exception raised along the way goes to the error report form.
     ''' </summary>
-    Private Sub frmReportCard_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmReportCard_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' CenterToScreen uses the size the form has at this point, before any label text below is
         ' set.
         Me.AutoSize = True

@@ -1,0 +1,36 @@
+''' <summary>
+''' The global module: the version, the data files and their passwords, and the helpers every form
+''' calls.
+''' </summary>
+Module modMain
+    Public Const Version As String = "25.1.0.0"
+    Public Const DefaultYear As String = "2025"
+    Public Const PhoneNumber As String = "1-800-555-0199"
+
+    ' The Jet passwords of the data files (SQLite files here, which keep none).
+    Public SecurityPwd As String = ""
+    Public BankPwd As String = ""
+    Public SecurityDB As String = Application.StartupPath & "\Files\Security.mdb"
+
+    Public KeyExpiryDate As String
+
+    ' Set just before clsNonAutoScrollPanel may scroll to a control, once.
+    Public bAllowScrollToControl As Boolean = False
+
+    Private Declare Function UnhookWindowsHookEx Lib "user32" (ByVal hHook As IntPtr) As Boolean
+    Private hKeyboardHook As IntPtr = IntPtr.Zero
+
+    Public Function OS_Version() As String
+        Return Environment.OSVersion.VersionString
+    End Function
+
+    ''' <summary>
+    ''' Releases the keyboard hook, if one is held.
+    ''' </summary>
+    Public Sub UnhookKeyboard()
+        If hKeyboardHook <> IntPtr.Zero Then
+            UnhookWindowsHookEx(hKeyboardHook)
+            hKeyboardHook = IntPtr.Zero
+        End If
+    End Sub
+End Module

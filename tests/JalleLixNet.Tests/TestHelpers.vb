@@ -1,0 +1,60 @@
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Fresh data files, SQL on them, and the closing of modal dialogs that a job opens.
+''' </summary>
+Module TestHelpers
+    Public ReadOnly Property FilesDir As String
+        Get
+            Return Path.Combine(Application.StartupPath, "Files")
+        End Get
+    End Property
+
+    ' Copies the fresh data files into Files, so that a test starts from them.
+    Public Sub FreshFiles()
+        Directory.CreateDirectory(FilesDir)
+        For Each strFile As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Fresh"), "*.mdb")
+            File.Copy(strFile, Path.Combine(FilesDir, Path.GetFileName(strFile)), True)
+        Next
+    End Sub
+
+    Public Function Query(ByVal strFile As String, ByVal strSql As String) As Object
+        Using cn As New SqliteConnection("Data Source=" & Path.Combine(FilesDir, strFile) & ";Version=3")
+            cn.Open()
+            Using cmd As New SqliteCommand(strSql, cn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Runs the action; each modal dialog it opens is answered by answer (or closed), and its
+    ''' title and label texts are kept in the returned list.
+    ''' </summary>
+    Public Function Answering(ByVal action As Action, Optional ByVal answer As Action(Of Form) = Nothing) As List(Of String)
+        Dim lstSeen As New List(Of String)
+        Dim tmr As New Timer With {.Interval = 50}
+        AddHandler tmr.Tick, Sub()
+                                 For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                     If frm.Modal AndAlso frm.Visible AndAlso frm.Tag IsNot "seen" Then
+                                         frm.Tag = "seen"
+                                         lstSeen.Add(frm.Text & ": " & String.Join(" ", AllText(frm)))
+                                         If answer IsNot Nothing Then answer(frm) Else frm.Close()
+                                     End If
+                                 Next
+                             End Sub
+        tmr.Start()
+        Try
+            action()
+        Finally
+            tmr.Stop()
+        End Try
+        Return lstSeen
+    End Function
+
+    Private Function AllText(ByVal ctl As Control) As IEnumerable(Of String)
+        Return ctl.Controls.Cast(Of Control)().SelectMany(Function(c) {c.Text}.Concat(AllText(c)))
+    End Function
+End Module
