@@ -7,7 +7,7 @@ Public Class frmFixDate
         lblLabel2.Text = "Your computer's date has been set back to " & Date.Now.Date & "."
     End Sub
 
-    Private Sub txtResetCode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtResetCode_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtResetCode.KeyPress
         If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) Then
             e.Handled = True
         End If
