@@ -105,7 +105,6 @@ Partial Class frmActivationKeys
         '
         'cmdOK
         '
-        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdOK.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.cmdOK.Font = New System.Drawing.Font("Arial", 9.75!)
         Me.cmdOK.Location = New System.Drawing.Point(190, 171)

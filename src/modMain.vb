@@ -12,13 +12,24 @@ Module modMain
     Public BankPwd As String = ""
     Public SecurityDB As String = Application.StartupPath & "\Files\Security.mdb"
 
-    Public KeyExpiryDate As String
+    ' Set from the activation key; an expired date and no study aid until a key is accepted.
+    Public KeyExpiryDate As String = NoKeyExpiryDate
+    Public SoftwareBits2 As Integer = 0
+    Public ClientName As String = ""
 
     ' Set just before clsNonAutoScrollPanel may scroll to a control, once.
     Public bAllowScrollToControl As Boolean = False
 
     Private Declare Function UnhookWindowsHookEx Lib "user32" (ByVal hHook As IntPtr) As Boolean
     Private hKeyboardHook As IntPtr = IntPtr.Zero
+
+    ' The hidden file holds the client's name, the activation key, the lock number and the last
+    ' date the program ran, a line each.
+    Private ReadOnly HiddenFile As String = Application.StartupPath & "\Files\.jallelix"
+    Private Const NoKeyExpiryDate As String = "2000-01-01"
+    Private strActivationKey As String = ""
+    Private strLockNumber As String = ""
+    Private dteLastRun As Date = Date.MinValue
 
     Public Function OS_Version() As String
         Return Environment.OSVersion.VersionString
@@ -31,6 +42,119 @@ Module modMain
         If hKeyboardHook <> IntPtr.Zero Then
             UnhookWindowsHookEx(hKeyboardHook)
             hKeyboardHook = IntPtr.Zero
+        End If
+    End Sub
+
+    ' Loads the hidden file into the client's name, key, lock number and last-run date; without
+    ' it they are empty.
+    Private Sub ReadHiddenFile()
+        Dim strLines() As String = If(IO.File.Exists(HiddenFile), IO.File.ReadAllLines(HiddenFile), New String() {})
+        If strLines.Length < 4 Then strLines = {"", "", "", ""}
+        ClientName = strLines(0)
+        strActivationKey = strLines(1)
+        strLockNumber = strLines(2)
+        Date.TryParseExact(strLines(3), "yyyy-MM-dd", Nothing, Globalization.DateTimeStyles.None, dteLastRun)
+    End Sub
+
+    ''' <summary>
+    ''' Writes the client's name, the key, the lock number and today as the last-run date to the
+    ''' hidden file.
+    ''' </summary>
+    Public Function UpdateHiddenFile() As Boolean
+        Try
+            dteLastRun = Date.Today
+            If IO.File.Exists(HiddenFile) Then IO.File.SetAttributes(HiddenFile, IO.FileAttributes.Normal)
+            IO.File.WriteAllLines(HiddenFile, {ClientName, strActivationKey, strLockNumber, dteLastRun.ToString("yyyy-MM-dd")})
+            IO.File.SetAttributes(HiddenFile, IO.FileAttributes.Hidden)
+            Return True
+        Catch ex As Exception
+            Dim frmError As New frmErrorReport
+            frmError.txtError.Text = "Code:  GT060" & vbNewLine & "Error while saving the licence information." & vbNewLine & _
+                ex.Message & vbNewLine & vbNewLine & "Windows Version:  " & OS_Version()
+            frmError.ShowDialog()
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The stored lock number; the first call makes a random one and stores it.
+    ''' </summary>
+    Public Function GenerateLockNumber() As String
+        ReadHiddenFile()
+        If strLockNumber = "" Then Return ResetLockNumber()
+        Return strLockNumber
+    End Function
+
+    ''' <summary>
+    ''' Makes a new random lock number, stores it and returns it.
+    ''' </summary>
+    Public Function ResetLockNumber() As String
+        ReadHiddenFile()
+        strLockNumber = New Random().Next(10000000, 100000000).ToString()
+        UpdateHiddenFile()
+        Return strLockNumber
+    End Function
+
+    ' The check digits of a key: its bitmask and expiry date hashed with this machine's lock number.
+    Private Function CheckDigits(ByVal strKeyStart As String, ByVal intDigits As Integer) As String
+        Dim bytHash() As Byte = Security.Cryptography.SHA256.Create().ComputeHash(Text.Encoding.ASCII.GetBytes(strLockNumber & "|" & strKeyStart))
+        Return (BitConverter.ToUInt64(bytHash, 0) Mod CULng(10 ^ intDigits)).ToString(New String("0"c, intDigits))
+    End Function
+
+    ''' <summary>
+    ''' Accepts a key of at least 14 digits (the aid bitmask, the expiry date yyyyMMdd and check
+    ''' digits) whose check digits match this machine's lock number: then SoftwareBits2 and
+    ''' KeyExpiryDate come from it, and with bNewKey it is kept. A refused key changes nothing.
+    ''' </summary>
+    Public Function CheckActivationKey(ByVal strKey As String, ByVal bSilent As Boolean, ByVal bNewKey As Boolean) As Boolean
+        Dim dteExpiry As Date
+        GenerateLockNumber()
+        If strKey.Length < 14 OrElse Not strKey.All(AddressOf Char.IsDigit) OrElse _
+            Not Date.TryParseExact(strKey.Substring(3, 8), "yyyyMMdd", Nothing, Globalization.DateTimeStyles.None, dteExpiry) OrElse _
+            CheckDigits(strKey.Substring(0, 11), strKey.Length - 11) <> strKey.Substring(11) Then
+            If Not bSilent Then
+                Dim msg As New frmMessageBox
+                msg.Text = "Invalid Activation Key"
+                msg.cmdOK.Text = "OK"
+                msg.lblMsg.Text = "This activation key is not valid for your lock number.  Please ensure you typed it properly and try again."
+                msg.ShowDialog()
+            End If
+            Return False
+        End If
+
+        SoftwareBits2 = CInt(strKey.Substring(0, 3))
+        KeyExpiryDate = dteExpiry.ToString("yyyy-MM-dd")
+        If bNewKey Then strActivationKey = strKey
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Reads the hidden file and tblDeactivated: deactivated, with no key or with a refused key
+    ''' no study aid is open and the key has expired; otherwise both come from the key.
+    ''' </summary>
+    Public Sub ActivationKeys()
+        Dim bDeactivated As Boolean = False
+        Try
+            ReadHiddenFile()
+            Dim dbConnection As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & SecurityDB & ";User ID=Admin;Jet OLEDB:Database Password=" & SecurityPwd)
+            dbConnection.Open()
+            Dim dbReader As OleDb.OleDbDataReader = New OleDb.OleDbCommand("SELECT * from tblDeactivated", dbConnection).ExecuteReader
+            Do While dbReader.Read
+                If dbReader("Deactivated") = True Then bDeactivated = True
+            Loop
+            dbReader.Close()
+            dbConnection.Close()
+        Catch ex As Exception
+            Dim frmError As New frmErrorReport
+            frmError.txtError.Text = "Code:  GT061" & vbNewLine & "Error while reading the activation key." & vbNewLine & _
+                ex.Message & vbNewLine & vbNewLine & "Windows Version:  " & OS_Version()
+            frmError.ShowDialog()
+            bDeactivated = True
+        End Try
+
+        If bDeactivated OrElse Not CheckActivationKey(strActivationKey, True, False) Then
+            SoftwareBits2 = 0
+            KeyExpiryDate = NoKeyExpiryDate
         End If
     End Sub
 End Module

@@ -54,6 +54,11 @@ Module TestHelpers
         Return lstSeen
     End Function
 
+    ' Raises a key event on the control as typing would (OnKeyPress, OnKeyDown).
+    Public Sub RaiseKey(ByVal ctl As Control, ByVal strEvent As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(strEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {e})
+    End Sub
+
     Private Function AllText(ByVal ctl As Control) As IEnumerable(Of String)
         Return ctl.Controls.Cast(Of Control)().SelectMany(Function(c) {c.Text}.Concat(AllText(c)))
     End Function
