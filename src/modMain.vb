@@ -17,6 +17,24 @@ Module modMain
     ' Set just before clsNonAutoScrollPanel may scroll to a control, once.
     Public bAllowScrollToControl As Boolean = False
 
+    ' The quick reference: the guide's resource name in the program, the resource frmShowPFP shows
+    ' and its number of pages.
+    Public Const QuickReference As String = "JalleLix.Net.QuickReference.pdf"
+    Public PFPresName As String
+    Public TotalPages As Integer
+
+    ''' <summary>
+    ''' Shows the PDF embedded in the program under strResName in a new frmShowPFP.
+    ''' </summary>
+    Public Sub LoadPDF(ByVal strResName As String)
+        PFPresName = strResName
+        Dim frm As New frmShowPFP
+        frm.PdfDocument1.Load(System.Reflection.Assembly.GetExecutingAssembly().GetManifestResourceStream(strResName))
+        TotalPages = frm.PdfDocument1.PageCount
+        frm.lblTotalPages.Text = "of " & TotalPages
+        frm.Show()
+    End Sub
+
     Private Declare Function UnhookWindowsHookEx Lib "user32" (ByVal hHook As IntPtr) As Boolean
     Private hKeyboardHook As IntPtr = IntPtr.Zero
 
