@@ -410,6 +410,14 @@ Namespace Global.O2S.Components.PDFView4NET
             End Get
         End Property
 
+        ' Mono raises Click on the mouse press, before the clicked node is selected; it is selected
+        ' here first, so that SelectedBookmark is the one clicked.
+        Protected Overrides Sub OnClick(ByVal e As EventArgs)
+            Dim node As TreeNode = GetNodeAt(PointToClient(MousePosition))
+            If node IsNot Nothing Then SelectedNode = node
+            MyBase.OnClick(e)
+        End Sub
+
         Private Sub m_Document_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles m_Document.Changed
             Nodes.Clear()
             If m_Document IsNot Nothing Then AddNodes(Nodes, m_Document.Bookmarks)

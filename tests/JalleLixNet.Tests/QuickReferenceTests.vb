@@ -137,7 +137,8 @@ Public Class QuickReferenceTests
         Assert.Equal("Bookmarks", frm.lblPanel1Title.Text)
 
         Assert.Equal(4, frm.PdfBookmarksView1.Nodes.Count)
-        frm.PdfBookmarksView1.SelectedNode = frm.PdfBookmarksView1.Nodes(2)
+        ' The pointer is put on the third bookmark, then it is clicked.
+        Cursor.Position = frm.PdfBookmarksView1.PointToScreen(frm.PdfBookmarksView1.Nodes(2).Bounds.Location + New Drawing.Size(5, 5))
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm.PdfBookmarksView1, {EventArgs.Empty})
         Assert.Equal("3", frm.txtPage.Text)
         frm.Close()
