@@ -29,6 +29,43 @@ Partial Public Class frmQuestion
         LoadQuestion()
         cmdJumpTo.Focus()
     End Sub
+
+    Private Sub frmQuestion_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' The answer on screen is kept, the clock stops, and the main menu that
+        ' frmQuestion_Load hid comes back.
+        bFormClosing = True
+        Timer1.Enabled = False
+        UpdateAnswer()
+        frmMainMenu.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Sets TotalQuestions to the number of questions in the section's table. A failure is
+    ''' reported as GT048 and leaves TotalQuestions as it was.
+    ''' </summary>
+    Private Sub CountRecords()
+        Try
+            Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+            Dim cnDatabase As New OleDbConnection(strConnection)
+            cnDatabase.Open()
+
+            Dim cmdCount As New OleDbCommand("SELECT COUNT(*) AS [NumberOfQuestions] from " & strTableName, cnDatabase)
+            Dim drReader As OleDbDataReader = cmdCount.ExecuteReader()
+            drReader.Read()
+            TotalQuestions = drReader.Item("NumberOfQuestions")
+            drReader.Close()
+            cnDatabase.Close()
+
+        Catch ex As Exception
+            Dim Report As New frmErrorReport
+            If Not ex.StackTrace = vbNullString Then
+                Report.txtError.Text = "Code:  GT048" & vbCrLf & "Error while counting the questions." & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Windows Version:  " & OS_Version() & vbCrLf & vbCrLf & ex.StackTrace
+            Else
+                Report.txtError.Text = "Code:  GT048" & vbCrLf & "Error while counting the questions." & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Windows Version:  " & OS_Version()
+            End If
+            Report.ShowDialog()
+        End Try
+    End Sub
 #End Region
 
 #Region "Move Buttons"

@@ -1,15 +1,9 @@
 Partial Class frmQuestion
     Inherits System.Windows.Forms.Form
 
-    Private bFormClosing As Boolean
-    Private bResetTime As Boolean
-    Private intScore As Integer
-    Private intTotalScore As Integer
-    Private intLastButtonClicked As Integer
     Friend WithEvents txQuestion As TXTextControl.TextControl
     Friend WithEvents txUserSolution As TXTextControl.TextControl
     Friend WithEvents lblBuffer As System.Windows.Forms.Label
-    Private bReLoadControls As Boolean
     Friend WithEvents lblUsersSolution As System.Windows.Forms.Label
     Friend WithEvents lblAnswerKey As System.Windows.Forms.Label
     Friend WithEvents lblSolution As System.Windows.Forms.Label

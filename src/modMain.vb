@@ -14,6 +14,20 @@ Module modMain
 
     Public KeyExpiryDate As String
 
+    ' The main window, hidden while a section's questions are open (frmMain is assigned to it).
+    Public frmMainMenu As Form
+    ' The section being worked: its bank file and question table, the question shown and their
+    ' count, the seconds left (timed test) or spent, and its mode: written answers (constructed
+    ' response), timed test, and review of a test's solutions.
+    Public strFileName As String
+    Public strTableName As String
+    Public CurrentQuestion As Integer
+    Public TotalQuestions As Integer
+    Public TimeRemaining As Integer
+    Public bTest As Boolean = False
+    Public bConstructed As Boolean = False
+    Public bSolutions As Boolean = False
+
     ' Set just before clsNonAutoScrollPanel may scroll to a control, once.
     Public bAllowScrollToControl As Boolean = False
 
