@@ -253,7 +253,7 @@ Partial Public Class frmQuestion
                     ' 25 px gap under the question.
                     lblUsersSolution.Location = New Point(lblUsersSolution.Location.X, txQuestion.Location.Y + txQuestion.Size.Height + 25)
                     b_data = oDR.Item("Solution")
-                    Me.txUserSolution.Load(b_data, TXTextControl.BinaryStreamType.InternalFormat)
+                    Me.txUserSolution.Load(b_data, TXTextControl.BinaryStreamType.InternalUnicodeFormat)
                     txUserSolution.Location = New Point(txUserSolution.Location.X, lblUsersSolution.Location.Y + lblUsersSolution.Size.Height)
 
                     ' VB And evaluates both sides, so CheckForUnanswered(1) still runs on the last
