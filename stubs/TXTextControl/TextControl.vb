@@ -170,7 +170,7 @@ Namespace Global.TXTextControl
         ' With vertical auto size the height is that of the wrapped text.
         Private Sub FitHeight()
             Dim intText As Integer = TextRenderer.MeasureText(Text & " ", Font, New Size(Math.Max(ClientSize.Width - 8, 1), Integer.MaxValue), TextFormatFlags.WordBreak Or TextFormatFlags.TextBoxControl).Height
-            Dim intHeight As Integer = intText + (Height - ClientSize.Height) + 6
+            Dim intHeight As Integer = intText + (Height - ClientSize.Height) + 10
             If intHeight > Height AndAlso AutoControlSize.AutoExpand = AutoSizeDirection.Vertical Then
                 Height = intHeight
                 RaiseEvent VExpanded(Me, EventArgs.Empty)
