@@ -6,6 +6,8 @@ Module modMain
     Public Const Version As String = "25.1.0.0"
     Public Const DefaultYear As String = "2025"
     Public Const PhoneNumber As String = "1-800-555-0199"
+    ' This version stops opening the study aids on this date.
+    Public DoomsdayDate As String = "2027-12-31"
 
     ' The Jet passwords of the data files (SQLite files here, which keep none).
     Public SecurityPwd As String = ""
@@ -16,6 +18,12 @@ Module modMain
     Public KeyExpiryDate As String = NoKeyExpiryDate
     Public SoftwareBits2 As Integer = 0
     Public ClientName As String = ""
+
+    ' The study aid checked on the main window and the one opened (1 to 5), and the section.
+    Public CheckedAid As Integer = 0
+    Public ActiveStudyAid As Integer = 0
+    Public ActiveSection As Integer = 0
+    Public BankComingFrom As String = ""
 
     ' The main window, hidden while a section's questions are open (frmMain is assigned to it).
     Public frmMainMenu As Form
@@ -52,6 +60,7 @@ Module modMain
         frm.Show()
     End Sub
 
+    Private Declare Sub ResetFPU Lib "msvcrt" Alias "_fpreset" ()
     Private Declare Function UnhookWindowsHookEx Lib "user32" (ByVal hHook As IntPtr) As Boolean
     Private hKeyboardHook As IntPtr = IntPtr.Zero
 
@@ -62,6 +71,49 @@ Module modMain
     Private strActivationKey As String = ""
     Private strLockNumber As String = ""
     Private dteLastRun As Date = Date.MinValue
+
+    ''' <summary>
+    ''' Starts the program behind the licence: the agreement on the first run, the date fix when
+    ''' the computer's date is before the last run, the product info, then the main window.
+    ''' </summary>
+    Public Sub Main()
+        Application.EnableVisualStyles()
+        ActivationKeys()
+
+        If ClientName = "" Then
+            Dim frmAgree As New frmAgreement
+            If frmAgree.ShowDialog() <> DialogResult.Yes Then Exit Sub
+            ClientName = frmAgree.txtName.Text
+        End If
+
+        If Date.Today < dteLastRun Then
+            Dim frmDate As New frmFixDate
+            If frmDate.ShowDialog() = DialogResult.Cancel Then Exit Sub
+        End If
+        UpdateHiddenFile()
+
+        Dim frmInfo As New frmAdvertisement
+        frmInfo.lblMsg1.LinkArea = New LinkArea(0, 0)
+        frmInfo.lblMsg1.Text = "Galbelio && Associates offers five study aids for the financial planning exams: the Collection of 1,000 Questions, the Strategic Study Aid, the Financial Planning Case Studies, Financial Calculations for the Financial Planner and Exam Writing Techniques."
+        frmInfo.lblMsg2.Text = "www.tutor.example"
+        ' Left-aligned: Mono draws a centred link outside its label.
+        frmInfo.lblMsg2.TextAlign = ContentAlignment.TopLeft
+        frmInfo.lblTradeMark.Text = "CFP®, AFP® and QAFP™ are trademarks of their owners, used under licence."
+        frmInfo.ShowDialog()
+
+        frmMainMenu = New frmMain
+        Application.Run(frmMainMenu)
+    End Sub
+
+    ''' <summary>
+    ''' Resets the floating-point unit through the C runtime; skipped where it has no _fpreset.
+    ''' </summary>
+    Public Sub FixFPU()
+        Try
+            ResetFPU()
+        Catch ex As Exception When TypeOf ex Is DllNotFoundException OrElse TypeOf ex Is EntryPointNotFoundException
+        End Try
+    End Sub
 
     Public Function OS_Version() As String
         Return Environment.OSVersion.VersionString

@@ -124,6 +124,12 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
+        Default Public ReadOnly Property Item(ByVal ordinal As Integer) As Object
+            Get
+                Return rdrSqlite(ordinal)
+            End Get
+        End Property
+
         Public Function Read() As Boolean
             Return rdrSqlite.Read()
         End Function

@@ -33,12 +33,13 @@ Module TestHelpers
     ''' Runs the action; each modal dialog it opens is answered by answer (or closed), and its
     ''' title and label texts are kept in the returned list.
     ''' </summary>
-    Public Function Answering(ByVal action As Action, Optional ByVal answer As Action(Of Form) = Nothing) As List(Of String)
+    Public Function Answering(ByVal action As Action, Optional ByVal answer As Action(Of Form) = Nothing, Optional ByVal bAnyWindow As Boolean = False) As List(Of String)
         Dim lstSeen As New List(Of String)
+        Dim lstBefore As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
         Dim tmr As New Timer With {.Interval = 50}
         AddHandler tmr.Tick, Sub()
                                  For Each frm As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                     If frm.Modal AndAlso frm.Visible AndAlso frm.Tag IsNot "seen" Then
+                                     If (frm.Modal OrElse (bAnyWindow AndAlso Not lstBefore.Contains(frm))) AndAlso frm.Visible AndAlso frm.Tag IsNot "seen" Then
                                          frm.Tag = "seen"
                                          lstSeen.Add(frm.Text & ": " & String.Join(" ", AllText(frm)))
                                          If answer IsNot Nothing Then answer(frm) Else frm.Close()
@@ -48,6 +49,11 @@ Module TestHelpers
         tmr.Start()
         Try
             action()
+            ' A window shown without a modal loop is seen while the events are handled here.
+            Dim dtEnd As Date = Date.Now.AddMilliseconds(If(bAnyWindow, 300, 0))
+            Do While Date.Now < dtEnd
+                Application.DoEvents()
+            Loop
         Finally
             tmr.Stop()
         End Try
