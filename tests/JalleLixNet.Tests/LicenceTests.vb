@@ -27,10 +27,10 @@ Public Class LicenceTests
         Assert.Contains(strLock.Substring(2), File.ReadAllText(HiddenFile))
 
         Dim e As New KeyPressEventArgs("a"c)
-        RaiseKey(frm.txtActKey, "OnKeyPress", e)
+        Raise(frm.txtActKey, "OnKeyPress", e)
         Assert.True(e.Handled)
         e = New KeyPressEventArgs("7"c)
-        RaiseKey(frm.txtActKey, "OnKeyPress", e)
+        Raise(frm.txtActKey, "OnKeyPress", e)
         Assert.False(e.Handled)
         frm.Close()
     End Sub
@@ -61,7 +61,7 @@ Public Class LicenceTests
         Dim frm As New frmActivationKeys
         frm.Show()
         Dim strOld As String = frm.txtLockNumber.Text
-        Dim lstSeen As List(Of String) = Answering(Sub() RaiseKey(frm.txtActKey, "OnKeyDown", New KeyEventArgs(Keys.Alt Or Keys.R)))
+        Dim lstSeen As List(Of String) = Answering(Sub() Raise(frm.txtActKey, "OnKeyDown", New KeyEventArgs(Keys.Alt Or Keys.R)))
         Assert.StartsWith("Reset Lock Number", lstSeen.Single())
         Dim strNew As String = GenerateLockNumber()
         Assert.Contains(strNew, frm.lblLockNumber.Text)

@@ -27,11 +27,6 @@ Public Class QuestionTests
         Return Query(Bank, "SELECT " & strColumns & " FROM tblBank1 WHERE QuestionNumber = " & intQuestion).ToString()
     End Function
 
-    ' Raises an event the way the window system does (a click on a text box, leaving the window).
-    Private Sub Raise(ByVal ctl As Control, ByVal strMethod As String)
-        ctl.GetType().GetMethod(strMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {EventArgs.Empty})
-    End Sub
-
     ' Answers the Jump To prompt with strNumber; other dialogs are closed.
     Private Function JumpTo(ByVal frm As frmQuestion, ByVal strNumber As String) As List(Of String)
         Return Answering(Sub() frm.cmdJumpTo.PerformClick(),

@@ -60,9 +60,9 @@ Module TestHelpers
         Return lstSeen
     End Function
 
-    ' Raises a key event on the control as typing would (OnKeyPress, OnKeyDown).
-    Public Sub RaiseKey(ByVal ctl As Control, ByVal strEvent As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(strEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {e})
+    ' Raises an event the way the window system does (a key, a click on a text box, leaving the window).
+    Public Sub Raise(ByVal ctl As Control, ByVal strMethod As String, Optional ByVal e As EventArgs = Nothing)
+        ctl.GetType().GetMethod(strMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {If(e, EventArgs.Empty)})
     End Sub
 
     Private Function AllText(ByVal ctl As Control) As IEnumerable(Of String)
