@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Reflection
 
 ''' <summary>
 ''' The question screen as a section start opens it: multiple choice (tblBank1) and written
