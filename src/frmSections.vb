@@ -1,9 +1,9 @@
 Imports System.Data.OleDb
 
 ''' <summary>
-''' The sections window of the study aid in ActiveStudyAid: it lists the sections that the aid's
-''' bank file names in tblSections, and opens them for practice, a timed test, its review or the
-''' report card. After each section closes, its tblSystem columns are brought up to date.
+''' The sections window of the study aid in ActiveStudyAid when it opens: it lists the sections
+''' that the aid's bank file names in tblSections, and opens them for practice, a timed test, its
+''' review or the report card. After each section closes, its tblSystem columns are brought up to date.
 ''' </summary>
 Public Class frmSections
     Inherits Form
@@ -14,11 +14,13 @@ Public Class frmSections
     Friend WithEvents cmdReportCard As Button
     Friend WithEvents cmdClose As Button
 
+    ' The aid this window was opened for: ActiveStudyAid changes when another aid's window opens.
+    Private intStudyAid As Integer = ActiveStudyAid
     Private rowStudyAid As DataRow
     Private tblSections As DataTable
 
     Public Sub New()
-        rowStudyAid = New clsDataTable().MakeDataTable().Rows(ActiveStudyAid - 1)
+        rowStudyAid = New clsDataTable().MakeDataTable().Rows(intStudyAid - 1)
         Me.Text = rowStudyAid("BankName")
         Me.ClientSize = New Size(520, 400)
         Me.StartPosition = FormStartPosition.CenterScreen
@@ -33,7 +35,7 @@ Public Class frmSections
         Me.Controls.AddRange({lstSections, cmdPractice, cmdTimedTest, cmdReviewTest, cmdReportCard, cmdClose})
 
         ' Only the Collection and the Strategic aid have report cards.
-        cmdReportCard.Visible = (ActiveStudyAid = 1 Or ActiveStudyAid = 2)
+        cmdReportCard.Visible = (intStudyAid = 1 Or intStudyAid = 2)
     End Sub
 
     Private Sub frmSections_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
@@ -83,14 +85,20 @@ Public Class frmSections
             frmQuestions.ShowDialog()
 
             ' A timed test is marked when it ends: each answered question is done, and correct
-            ' where the answer given is the right one.
-            If bTimedTest Then RunSql("UPDATE " & strTableName & " Set [Done] = True, [Correct] = ([YourAnswer] = [Answer]) where [YourAnswer] <> -1")
+            ' where the answer given is the right one. A done question needs a TimeElapsed.
+            If bTimedTest Then RunSql("UPDATE " & strTableName & " Set [Done] = True, [Correct] = ([YourAnswer] = [Answer]), [TimeElapsed] = IIf([TimeElapsed] Is Null, 0, [TimeElapsed]) where [YourAnswer] <> -1")
 
             Dim intTotal As Integer = CInt(RunSql("SELECT count(*) from " & strTableName))
             Dim intDone As Integer = CInt(RunSql("SELECT count(*) from " & strTableName & " where [Done] = True"))
             Dim intStatus As Integer = If(intDone = 0, 0, If(intDone < intTotal, 1, 2))
-            RunSql("UPDATE tblSystem Set [" & strTableName & "] = ?, [" & strTableName & "Total] = ?, [" & strTableName & "Correct] = ?", _
-                intStatus, intTotal, RunSql("SELECT count(*) from " & strTableName & " where [Correct] = True"))
+            Dim objTotal As Object = intTotal
+            Dim objCorrect As Object = RunSql("SELECT count(*) from " & strTableName & " where [Correct] = True")
+            If bConstructed Then
+                ' Written answers are marked in marks: those earned against those the criteria offer.
+                objTotal = RunSql("SELECT sum([Score01] + [Score02] + [Score03] + [Score04] + [Score05] + [Score06] + [Score07] + [Score08] + [Score09] + [Score10]) from " & strTableName)
+                objCorrect = RunSql("SELECT sum([TotalMarks]) from " & strTableName)
+            End If
+            RunSql("UPDATE tblSystem Set [" & strTableName & "] = ?, [" & strTableName & "Total] = ?, [" & strTableName & "Correct] = ?", intStatus, objTotal, objCorrect)
         Catch ex As Exception
             Dim frmError As New frmErrorReport
             frmError.txtError.Text = "Code:  GT063" & vbNewLine & "Error while recording the progress of the section." & vbNewLine & _
@@ -132,7 +140,7 @@ Public Class frmSections
     End Sub
 
     Private Sub cmdReportCard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdReportCard.Click
-        If ActiveStudyAid = 1 Then
+        If intStudyAid = 1 Then
             Dim frmCard As New frmReportCard
             frmCard.ShowDialog()
         Else

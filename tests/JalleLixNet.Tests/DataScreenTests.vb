@@ -150,7 +150,7 @@ Public Class ReportCardTests
     <Fact>
     Public Sub StrategicCardTotalsMultipleChoiceAndWritten()
         FreshFiles()
-        Query("GalbelioStrategicFinancialPlanning0125.mdb", "UPDATE tblSystem SET tblBank1 = 2, tblBank1Correct = 2, tblBank10 = 2, tblBank10Correct = 1")
+        Query("GalbelioStrategicFinancialPlanning0125.mdb", "UPDATE tblSystem SET tblBank1 = 2, tblBank1Correct = 2, tblBank10 = 2, tblBank10Total = 2, tblBank10Correct = 1")
         Dim frm As New frmReportCard2
         frm.Show()
         Assert.Equal("2/2", frm.lblMCTotal.Text)

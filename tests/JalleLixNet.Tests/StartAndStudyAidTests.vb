@@ -190,4 +190,67 @@ Public Class StartAndStudyAidTests
         Assert.False(frm.cmdTimedTest.Enabled)
         frm.Close()
     End Sub
+
+    <Fact>
+    Public Sub EachSectionsWindowOpensTheReportCardOfItsOwnAid()
+        Dim frm As frmMain = MainWindow(3)
+        frm.optCollection.Checked = True
+        frm.cmdUseStudyAid.PerformClick()
+        Dim frmCollection As frmSections = Application.OpenForms.OfType(Of frmSections)().Last()
+        frm.optStrategic.Checked = True
+        frm.cmdUseStudyAid.PerformClick()
+        Application.OpenForms.OfType(Of frmSections2)().Last().Close()
+        Dim frmCard As Form = Nothing
+        Answering(Sub() frmCollection.cmdReportCard.PerformClick(),
+            Sub(f)
+                frmCard = f
+                f.Close()
+            End Sub)
+        Assert.IsType(Of frmReportCard)(frmCard)
+        frmCollection.Close()
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub WrittenAnswersReachTheReportCardAsMarks()
+        FreshFiles()
+        Dim frm As frmSections = Sections(2, 9)
+        Answering(Sub() frm.cmdPractice.PerformClick(),
+            Sub(f)
+                Dim frmQ As frmQuestion = TryCast(f, frmQuestion)
+                If frmQ Is Nothing Then f.DialogResult = DialogResult.Yes : Exit Sub
+                For Each chkTicked() As CheckBox In {New CheckBox() {frmQ.chkCriteria02, frmQ.chkCriteria03}, New CheckBox() {frmQ.chkCriteria01}}
+                    frmQ.txUserSolution.Text = "My plan in three parts."
+                    Answering(Sub() frmQ.cmdSolution.PerformClick(), Sub(m) m.DialogResult = DialogResult.Yes)
+                    For Each chk As CheckBox In chkTicked
+                        Raise(chk, "OnClick")
+                    Next
+                    frmQ.cmdMoveNext.PerformClick()
+                Next
+                frmQ.Close()
+            End Sub)
+        Assert.Equal("2 8 4", Query("GalbelioStrategicFinancialPlanning0125.mdb", "SELECT tblBank10 || ' ' || tblBank10Total || ' ' || tblBank10Correct FROM tblSystem"))
+        Dim frmCard As New frmReportCard2
+        frmCard.Show()
+        Assert.Equal("4/8", frmCard.lblTbl10Score.Text)
+        Assert.Equal("4/8", frmCard.lblCRTotal.Text)
+        frmCard.Close()
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PracticeAfterATimedTestShowsTheMarkedQuestion()
+        FreshFiles()
+        Dim frm As frmSections = Sections(5, 0)
+        Answer(frm.cmdTimedTest, {2}, False)
+        Dim lstShown As New List(Of String)
+        Answering(Sub() frm.cmdPractice.PerformClick(),
+            Sub(f)
+                lstShown.Add(f.GetType().Name)
+                If TypeOf f Is frmQuestion Then lstShown.Add(CType(f, frmQuestion).lblTime.Text & " " & CType(f, frmQuestion).cmdSolution.Enabled)
+                f.Close()
+            End Sub)
+        Assert.Equal({"frmQuestion", "Time Elapsed:  00:00:00 False"}, lstShown)
+        frm.Close()
+    End Sub
 End Class
