@@ -3,7 +3,8 @@ Imports System.Data.OleDb
 ''' <summary>
 ''' The sections window of the study aid in ActiveStudyAid when it opens: it lists the sections
 ''' that the aid's bank file names in tblSections, and opens them for practice, a timed test, its
-''' review or the report card. After each section closes, its tblSystem columns are brought up to date.
+''' review or the report card. After each section closes, its tblSystem columns are brought up
+''' to date.
 ''' </summary>
 Public Class frmSections
     Inherits Form
