@@ -82,7 +82,7 @@ Public Class clsDataTable
         row("IsTest") = "N"
         row("NumSubBanks") = "10"
         row("ExpiryDate") = KeyExpiryDate
-        row("IsCaseStudies") = "N"
+        row("IsCaseStudies") = "Y"
 
         table.Rows.Add(row)
 

@@ -12,9 +12,9 @@ Partial Public Class frmQuestion
         'Must check to see if the user has made their own settings.  If not, use default.
         Dim colour As String
 
+        Dim sqlConnectionSecurity As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" + "Data Source=" & SecurityDB & ";" + "User ID=Admin;Jet OLEDB:Database Password=" & SecurityPwd)
         Try
 
-            Dim sqlConnectionSecurity As New OleDb.OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;" + "Data Source=" & SecurityDB & ";" + "User ID=Admin;Jet OLEDB:Database Password=" & SecurityPwd)
             sqlConnectionSecurity.Open()
             Dim sqlCommandSecurity As New OleDb.OleDbCommand("SELECT * from tblDisplayOptions", sqlConnectionSecurity)
             Dim sqlReaderSecurity As OleDb.OleDbDataReader = sqlCommandSecurity.ExecuteReader()
@@ -57,6 +57,9 @@ Partial Public Class frmQuestion
             optAnswer6.BackColor = Color.FromName(colour)
             optAnswer7.BackColor = Color.FromName(colour)
             lblBuffer.BackColor = Color.FromName(colour)
+
+            ' With no saved row there is no zoom to apply, and the designer sizes stay.
+            If sqlReaderSecurity.HasRows = False Then Exit Sub
 
             'Modify the zoom factor
             ZoomFactor = sqlReaderSecurity("ZoomFactor")
@@ -157,6 +160,9 @@ Partial Public Class frmQuestion
 
             ' This is modal, so setup waits here until the learner closes the report.
             ErrorForm.ShowDialog()
+        Finally
+            ' Closing the connection also releases a reader left open by an error or the exit above.
+            sqlConnectionSecurity.Close()
         End Try
 
     End Sub

@@ -228,6 +228,12 @@ Public Class QuestionTests
         Assert.Equal(15.0F, frm.txQuestion.Font.Size, 1)
         Assert.Equal(16.5F, frm.optAnswer1.Font.Size, 1)
         Answering(Sub() frm.Close())
+
+        ' With no saved options the screen opens at its own sizes, with no error report.
+        Query("Security.mdb", "DELETE FROM tblDisplayOptions")
+        frm = Open("tblBank1")
+        Assert.Equal(11.25F, frm.optAnswer1.Font.Size, 2)
+        Answering(Sub() frm.Close())
     End Sub
 
     <Fact>

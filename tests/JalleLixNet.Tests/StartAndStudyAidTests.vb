@@ -92,6 +92,7 @@ Public Class StartAndStudyAidTests
 
         Dim optAids() As RadioButton = {frm.optCollection, frm.optStrategic, frm.optCaseStudies, frm.optFinCalcs, frm.optTechniques}
         Dim tblAids As DataTable = New clsDataTable().MakeDataTable()
+        Assert.Equal("Y", tblAids.Rows(2)("IsCaseStudies"))
         For intAid As Integer = 0 To 4
             optAids(intAid).Checked = True
             Dim lstShown As List(Of String) = Answering(Sub() frm.cmdUseStudyAid.PerformClick(), Nothing, True)
