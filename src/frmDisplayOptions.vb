@@ -22,7 +22,7 @@ Public Class frmDisplayOptions
         cboZoom.MaxDropDownItems = 11
 
         Dim dbProvider As String
-        Dim dbConnection As OleDbConnection
+        Dim dbConnection As OleDbConnection = Nothing
         Dim dbCommand As OleDbCommand
         Dim dbReader As OleDbDataReader
         Dim strColour As String
@@ -59,6 +59,7 @@ Public Class frmDisplayOptions
             dbConnection.Close()
 
         Catch ex As Exception
+            If dbConnection IsNot Nothing Then dbConnection.Close()
             ' Any failure to open or read the database selects the first item, 100.
             cboZoom.SelectedIndex = 0
         End Try
@@ -66,7 +67,7 @@ Public Class frmDisplayOptions
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         Dim dbProvider As String
-        Dim dbConnection As OleDbConnection
+        Dim dbConnection As OleDbConnection = Nothing
         Dim dbCommand As OleDbCommand
         Dim dbReader As OleDbDataReader
 
@@ -101,6 +102,7 @@ Public Class frmDisplayOptions
             dbConnection.Close()
 
         Catch ex As Exception
+            If dbConnection IsNot Nothing Then dbConnection.Close()
         End Try
 
         ' Set even when the save above failed.

@@ -8,7 +8,7 @@ Public Class frmErrorReport
     Private Sub cmdSendReport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSendReport.Click
         ' The report text becomes the body of a mailto link, so the user's default mail client
         ' opens with the report already filled in.
-        Process.Start("mailto:keys@vendor.example?Subject=JalleLix " & Version & " Error &Body=My name is <enter your full name here>. My error report is:  " & txtError.Text)
+        Process.Start("mailto:keys@vendor.example?Subject=JalleLix " & Version & " Error &Body=" & Uri.EscapeDataString("My name is <enter your full name here>. My error report is:  " & txtError.Text))
     End Sub
 
     ''' <summary>

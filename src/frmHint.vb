@@ -10,8 +10,8 @@ Public Class frmHint
         ' Set before loading so vertical auto-size wraps to this width: 776 - 32 = 744.
         txHint.Width = Panel1.Width - 32
 
+        Dim OleConnBank As OleDbConnection = Nothing
         Try
-            Dim OleConnBank As OleDbConnection
             Dim OleCmdBank As OleDbCommand
             Dim OleDRBank As OleDbDataReader
 
@@ -55,6 +55,7 @@ Public Class frmHint
             OleDRBank.Close()
             OleConnBank.Close()
         Catch Err As Exception
+            If OleConnBank IsNot Nothing Then OleConnBank.Close()
             Dim ErrorForm As New frmErrorReport
             If Err.StackTrace <> vbNullString Then
                 ErrorForm.txtError.Text = "Code:  GT057" & vbCrLf & "Error while loading hint from question bank." & vbCrLf & Err.Message & vbCrLf & vbCrLf & "Windows Version:  " & OS_Version() & vbCrLf & vbCrLf & Err.StackTrace
@@ -66,9 +67,9 @@ Public Class frmHint
     End Sub
 
     Sub SetupBackgroundColour()
+        Dim OleConnSecurity As OleDbConnection = Nothing
         Try
             Dim strBackgroundColour As String
-            Dim OleConnSecurity As OleDbConnection
             Dim OleCmdSecurity As OleDbCommand
             Dim OleDRSecurity As OleDbDataReader
 
@@ -114,6 +115,7 @@ Public Class frmHint
             OleConnSecurity.Close()
 
         Catch Err As Exception
+            If OleConnSecurity IsNot Nothing Then OleConnSecurity.Close()
             Dim ErrorForm As New frmErrorReport
             If Err.StackTrace <> vbNullString Then
                 ErrorForm.txtError.Text = "Code:  GT056" & vbCrLf & "Error while loading your saved background colour." & vbCrLf & Err.Message & vbCrLf & vbCrLf & "Windows Version:  " & OS_Version() & vbCrLf & vbCrLf & Err.StackTrace

@@ -50,10 +50,10 @@ Public Class frmMain
     ''' any failure, including a missing column or a value CInt cannot convert.
     ''' </summary>
     Private Function ResetTimer(ByVal strResetTime As String) As Integer
+        Dim ConnectionName As OleDbConnection = Nothing
         Try
             Dim strDBPath As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
 
-            Dim ConnectionName As OleDbConnection
             ConnectionName = New OleDbConnection(strDBPath)
             ConnectionName.Open()
             Dim TheSourceSelectCommand As New OleDbCommand("SELECT * from tblSystem", ConnectionName)
@@ -85,6 +85,8 @@ Public Class frmMain
             myError.ShowDialog()
 
             Return -1
+        Finally
+            If ConnectionName IsNot Nothing Then ConnectionName.Close()
         End Try
     End Function
 

@@ -47,16 +47,16 @@ Partial Public Class frmQuestion
         ' routine, so lblScore reads, for example, "0 of 7 Marks".
         intTotalScore = 0
 
+        ' =====================================================
+        '  Connect to database using OLEDB.
+        Dim strCon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+        ' The Jet 4.0 provider exists only for 32-bit processes, so this code must run as x86
+        ' to open the bank.
+        Dim oCN As New OleDb.OleDbConnection(strCon)
+
         ' Any failure inside, including a missing column or a bad cast from a row value, goes to
         ' the error report rather than to the caller.
         Try
-
-            ' =====================================================
-            '  Connect to database using OLEDB.
-            Dim strCon As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-            ' The Jet 4.0 provider exists only for 32-bit processes, so this code must run as x86
-            ' to open the bank.
-            Dim oCN As New OleDb.OleDbConnection(strCon)
 
             ' =====================================================
             '  Open Connection
@@ -1140,6 +1140,7 @@ Partial Public Class frmQuestion
             End If
             oCN.Close()
         Catch ex As Exception
+            oCN.Close()
 
             ' =====================================================
             '  Something happened while trying to load the

@@ -44,9 +44,9 @@ Partial Public Class frmQuestion
     ''' reported as GT048 and leaves TotalQuestions as it was.
     ''' </summary>
     Private Sub CountRecords()
+        Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+        Dim cnDatabase As New OleDbConnection(strConnection)
         Try
-            Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-            Dim cnDatabase As New OleDbConnection(strConnection)
             cnDatabase.Open()
 
             Dim cmdCount As New OleDbCommand("SELECT COUNT(*) AS [NumberOfQuestions] from " & strTableName, cnDatabase)
@@ -57,6 +57,7 @@ Partial Public Class frmQuestion
             cnDatabase.Close()
 
         Catch ex As Exception
+            cnDatabase.Close()
             Dim Report As New frmErrorReport
             If Not ex.StackTrace = vbNullString Then
                 Report.txtError.Text = "Code:  GT048" & vbCrLf & "Error while counting the questions." & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Windows Version:  " & OS_Version() & vbCrLf & vbCrLf & ex.StackTrace
@@ -106,13 +107,13 @@ Partial Public Class frmQuestion
 
 #Region "Unanswered and Wrong Answer Move Buttons"
     Public Function CheckForUnanswered(Direction As Integer) As Boolean
+        'Create a connection to the bank database
+        Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+        Dim cnDatabase As New OleDbConnection(strConnection)
         Try
             'Check to see if there is another unanswered question.  Direction signifies either forward through 
             'the question or backwards
             Dim sSQL As String
-            'Create a connection to the bank database
-            Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-            Dim cnDatabase As New OleDbConnection(strConnection)
             cnDatabase.Open()
 
             'Get data going forward or backwards based on what direction is passed on to the function.
@@ -153,6 +154,7 @@ Partial Public Class frmQuestion
 
 
         Catch ex As Exception
+            cnDatabase.Close()
 
             'There was an error.  Setup an error handle to give us information for debugging.
             Dim Report As New frmErrorReport
@@ -174,12 +176,12 @@ Partial Public Class frmQuestion
     End Function
 
     Public Function CheckForWrongAnswer() As Boolean
+        'Create a connection to the bank database
+        Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+        Dim cnDatabase As New OleDbConnection(strConnection)
         Try
             'Check to see if there is another question that was wrong.
             Dim sSQL As String
-            'Create a connection to the bank database
-            Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-            Dim cnDatabase As New OleDbConnection(strConnection)
             cnDatabase.Open()
 
             ' This check only looks forward from the current question.
@@ -203,6 +205,7 @@ Partial Public Class frmQuestion
 
 
         Catch ex As Exception
+            cnDatabase.Close()
 
             'There was an error.  Setup an error handle to give us information for debugging.
             Dim Report As New frmErrorReport
@@ -221,13 +224,13 @@ Partial Public Class frmQuestion
 
     Private Sub cmdMoveNextUnanswered_Click(sender As Object, e As EventArgs) Handles cmdMoveNextUnanswered.Click
         'Jump to the next unanswered question
+        'Create a connection to the bank database
+        Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+        Dim cnDatabase As New OleDbConnection(strConnection)
         Try
             ' Saving before the search stores the current answer under the current number. Once
             ' CurrentQuestion moves, the answer would be written to the wrong record.
             UpdateAnswer()
-            'Create a connection to the bank database
-            Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-            Dim cnDatabase As New OleDbConnection(strConnection)
             cnDatabase.Open()
 
             'Declare the command
@@ -271,6 +274,7 @@ Partial Public Class frmQuestion
             End If
 
         Catch ex As Exception
+            cnDatabase.Close()
 
             Dim Report As New frmErrorReport
             If Not ex.StackTrace = vbNullString Then
@@ -286,11 +290,11 @@ Partial Public Class frmQuestion
 
     Private Sub cmdPreviousUnanswered_Click(sender As Object, e As EventArgs) Handles cmdPreviousUnanswered.Click
         'Jump to the previous unanswered question
+        'Create a connection to the bank database
+        Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+        Dim cnDatabase As New OleDbConnection(strConnection)
         Try
             UpdateAnswer()
-            'Create a connection to the bank database
-            Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-            Dim cnDatabase As New OleDbConnection(strConnection)
             cnDatabase.Open()
 
             'Declare the command
@@ -331,6 +335,7 @@ Partial Public Class frmQuestion
             End If
 
         Catch ex As Exception
+            cnDatabase.Close()
 
             Dim Report As New frmErrorReport
             If Not ex.StackTrace = vbNullString Then
@@ -346,13 +351,13 @@ Partial Public Class frmQuestion
 
     Private Sub cmdMoveNextWrong_Click(sender As Object, e As EventArgs) Handles cmdMoveNextWrong.Click
 
+        'Create a connection to the bank database
+        Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+        Dim cnDatabase As New OleDbConnection(strConnection)
         Try
             ' Only questions already marked done and wrong are matched. A question that was
             ' skipped never appears here.
             UpdateAnswer()
-            'Create a connection to the bank database
-            Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-            Dim cnDatabase As New OleDbConnection(strConnection)
             cnDatabase.Open()
 
             'Declare the command
@@ -386,6 +391,7 @@ Partial Public Class frmQuestion
             End If
 
         Catch ex As Exception
+            cnDatabase.Close()
             Dim Report As New frmErrorReport
             If Not ex.StackTrace = vbNullString Then
                 Report.txtError.Text = "Code:  GT044" & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Windows Version:  " & OS_Version() & vbCrLf & vbCrLf & ex.StackTrace
@@ -475,11 +481,11 @@ Partial Public Class frmQuestion
             If bConstructed Then
                 'This is a constructed response question
 
+                Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+                Dim cnDatabase As New OleDbConnection(strConnection)
                 Try
                     ' In test mode this branch opens the connection and serialises the answer but
                     ' writes nothing to the bank.
-                    Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-                    Dim cnDatabase As New OleDbConnection(strConnection)
                     cnDatabase.Open()
 
                     'First we save the user's temp solution as a mass array
@@ -581,6 +587,7 @@ Partial Public Class frmQuestion
                     cnDatabase.Close()
 
                 Catch ex As Exception
+                    cnDatabase.Close()
                     'Error trying to write to the database.  Setup an error handle to give us information for debugging.
                     Dim Report As New frmErrorReport
                     If Not ex.StackTrace = vbNullString Then
@@ -620,11 +627,11 @@ Partial Public Class frmQuestion
                 End If
 
                 'Now let's update the database with the answer IF we are not in test mode
+                'Create a connection to the bank database
+                Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+                Dim cnDatabase As New OleDbConnection(strConnection)
                 Try
 
-                    'Create a connection to the bank database
-                    Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-                    Dim cnDatabase As New OleDbConnection(strConnection)
                     cnDatabase.Open()
 
                     'Set up the command
@@ -648,6 +655,7 @@ Partial Public Class frmQuestion
                     cnDatabase.Close()
 
                 Catch ex As Exception
+                    cnDatabase.Close()
 
                     'Error trying to write to the database.  Setup an error handle to give us information for debugging.
                     Dim Report As New frmErrorReport
@@ -742,6 +750,11 @@ Partial Public Class frmQuestion
 
     Private Sub cmdSolution_Click_1(sender As Object, e As EventArgs) Handles cmdSolution.Click
 
+        'Create a connection to the bank database
+        Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+        Dim cnDatabase As New OleDbConnection(strConnection)
+        Dim strMultiple As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+        Dim cnMultiple As New OleDbConnection(strMultiple)
         Try
             If bConstructed = True Then
                 bFormClosing = True
@@ -755,9 +768,6 @@ Partial Public Class frmQuestion
                 End Select
                 bFormClosing = False
 
-                'Create a connection to the bank database
-                Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-                Dim cnDatabase As New OleDbConnection(strConnection)
                 cnDatabase.Open()
 
                 ' This SELECT only confirms that a record exists for CurrentQuestion before it is
@@ -845,9 +855,6 @@ Partial Public Class frmQuestion
                     iUserAnswer = -1
                 End If
 
-                'Create a connection to the bank database
-                Dim strMultiple As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-                Dim cnMultiple As New OleDbConnection(strMultiple)
                 cnMultiple.Open()
 
                 'Search the database for the matching record that we need to compare the correct answer
@@ -905,6 +912,8 @@ Partial Public Class frmQuestion
             End If
 
         Catch ex As Exception
+            cnDatabase.Close()
+            cnMultiple.Close()
             Dim Report As New frmErrorReport
             If Not ex.StackTrace = vbNullString Then
                 Report.txtError.Text = "Code:  GT053" & vbCrLf & ex.Message & vbCrLf & vbCrLf & "Windows Version:  " & OS_Version() & vbCrLf & vbCrLf & ex.StackTrace

@@ -55,8 +55,8 @@ Partial Public Class frmQuestion
 
 
     Private Sub cmdSoundBite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSoundBite.Click
+        Dim cn As OleDbConnection = Nothing
         Try
-            Dim cn As OleDbConnection
             Dim dr As OleDbDataReader
             Dim cmd As OleDbCommand
             Dim sConnect As String
@@ -112,6 +112,8 @@ Partial Public Class frmQuestion
                 frmError.txtError.Text = "Code:  GT055" & vbNewLine & ex.Message & vbNewLine & vbNewLine & "Windows Version:  " & OS_Version()
             End If
             frmError.ShowDialog()
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
 
     End Sub

@@ -57,11 +57,11 @@ Partial Public Class frmReportCard
         Dim totBusiness As Int16 = 0
         Dim totFinancial As Int16 = 0
 
+        ' The Jet 4.0 OLE DB provider exists only for 32-bit processes. The database file is
+        ' expected in the Files folder beside the executable.
+        Dim strConn As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Files\GalbelioCollection0125.mdb;User ID=Admin;Jet OLEDB:Database Password=" + BankPwd
+        Dim cnn As New OleDbConnection(strConn)
         Try
-            ' The Jet 4.0 OLE DB provider exists only for 32-bit processes. The database file is
-            ' expected in the Files folder beside the executable.
-            Dim strConn As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Files\GalbelioCollection0125.mdb;User ID=Admin;Jet OLEDB:Database Password=" + BankPwd
-            Dim cnn As New OleDbConnection(strConn)
             cnn.Open()
             Dim cmd = New OleDbCommand("SELECT * from tblSystem", cnn)
             Dim rdr As OleDbDataReader = cmd.ExecuteReader()
@@ -1041,6 +1041,7 @@ Partial Public Class frmReportCard
             cnn.Close()
 
         Catch ex As Exception
+            cnn.Close()
             'Error while counting the total number of records in the question bank
             Dim f As New frmErrorReport
             ' In Visual Basic, comparing a String with Nothing using <> treats Nothing as an empty

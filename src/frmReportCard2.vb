@@ -28,13 +28,13 @@ Public Class frmReportCard2
         Dim pptTotalCREnabled As Short = 0
         Dim pptTotalCRCorrect As Short = 0
 
+        ' The Jet 4.0 provider is only available to 32-bit processes, so conn.Open needs the
+        ' program to run as 32-bit. The .mdb file is expected in the Files folder beside the
+        ' executable.
+        Dim connString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Files\GalbelioStrategicFinancialPlanning0125.mdb" _
+            & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+        Dim conn As New OleDbConnection(connString)
         Try
-            ' The Jet 4.0 provider is only available to 32-bit processes, so conn.Open needs the
-            ' program to run as 32-bit. The .mdb file is expected in the Files folder beside the
-            ' executable.
-            Dim connString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & Application.StartupPath & "\Files\GalbelioStrategicFinancialPlanning0125.mdb" _
-                & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
-            Dim conn As New OleDbConnection(connString)
             Dim cmdCount As OleDbCommand
             Dim dtrCount As OleDbDataReader
 
@@ -462,6 +462,7 @@ Public Class frmReportCard2
 
             conn.Close()
         Catch ex As Exception
+            conn.Close()
             Dim errorReport As New frmErrorReport()
             ' The stack trace is appended only when there is one; the code, message and Windows
             ' version are the same in both branches.

@@ -40,9 +40,9 @@ Public Class frmSections
     End Sub
 
     Private Sub frmSections_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim dbConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & rowStudyAid("FileName") & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd)
         Try
             tblSections = New clsSectionTable().MakeDataTable()
-            Dim dbConnection As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & rowStudyAid("FileName") & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd)
             dbConnection.Open()
             Dim dbReader As OleDbDataReader = New OleDbCommand("SELECT * from tblSections", dbConnection).ExecuteReader
             Do While dbReader.Read
@@ -54,6 +54,7 @@ Public Class frmSections
             lstSections.DataSource = tblSections
             lstSections_SelectedIndexChanged(lstSections, EventArgs.Empty)
         Catch ex As Exception
+            dbConnection.Close()
             Dim frmError As New frmErrorReport
             frmError.txtError.Text = "Code:  GT062" & vbNewLine & "Error while reading the sections of the study aid." & vbNewLine & _
                 ex.Message & vbNewLine & vbNewLine & "Windows Version:  " & OS_Version()
@@ -117,14 +118,17 @@ Public Class frmSections
             dbCommand.Parameters.AddWithValue("?", objValue)
         Next
         dbConnection.Open()
-        If strSql.StartsWith("SELECT") Then
-            Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
-            If dbReader.Read Then objResult = dbReader(0)
-            dbReader.Close()
-        Else
-            dbCommand.ExecuteNonQuery()
-        End If
-        dbConnection.Close()
+        Try
+            If strSql.StartsWith("SELECT") Then
+                Dim dbReader As OleDbDataReader = dbCommand.ExecuteReader
+                If dbReader.Read Then objResult = dbReader(0)
+                dbReader.Close()
+            Else
+                dbCommand.ExecuteNonQuery()
+            End If
+        Finally
+            dbConnection.Close()
+        End Try
         Return objResult
     End Function
 
