@@ -1,4 +1,0 @@
-Partial Class frmReportCard
-    Inherits System.Windows.Forms.Form
-
-End Class
