@@ -1,3 +1,15 @@
+Option Strict Off
+Option Explicit On
+
+Imports VB = Microsoft.VisualBasic
+Imports TXTextControl
+Imports O2S.Components.PDFView4NET
+Imports O2S.Components.PDFRender4NET.IO
+Imports System.Threading
+Imports System.Drawing.Drawing2D
+Imports System.Management
+Imports JalleLix.Net.modMain
+
 Partial Public Class frmQuestion
     Inherits System.Windows.Forms.Form
 
@@ -20,6 +32,7 @@ Partial Public Class frmQuestion
     ''' code in the constructor may touch them before this call.
     ''' </summary>
     Public Sub New()
+        'Declare form controls via events
         InitializeComponent()
     End Sub
 
