@@ -24,10 +24,10 @@ Partial Public Class frmQuestion
         ' [25.1.0.0]  09/26/24 - Rewrote back end logic.
         ' -----------------------------------------------------
 
-        Dim bTemp As Boolean = False
+        Dim bNextWrong As Boolean = False
         ' Set to True only when the row is marked Done, or, in test mode, when solutions are being
         ' shown. It decides whether the answer key, criteria and model solution are shown.
-        Dim bLastQuestion As Boolean = False
+        Dim bQuestionDone As Boolean = False
 
         ' =====================================================
         ' Used to control re-size events and prevent window
@@ -282,7 +282,7 @@ Partial Public Class frmQuestion
                     If CurrentQuestion = 1 Then
                         cmdMovePrevious.Enabled = False
                         cmdMoveNext.Enabled = True
-                        bTemp = True
+                        bNextWrong = True
                     End If
 
                     ' =====================================================
@@ -291,7 +291,7 @@ Partial Public Class frmQuestion
                     If CurrentQuestion = TotalQuestions Then
                         cmdMovePrevious.Enabled = True
                         cmdMoveNext.Enabled = False
-                        bTemp = False
+                        bNextWrong = False
                     End If
 
                     ' =====================================================
@@ -303,7 +303,7 @@ Partial Public Class frmQuestion
                         ' A Done row must hold a TimeElapsed value. A DBNull there makes CType
                         ' throw, and the load ends in the Catch block with the form half updated.
                         If oDR.Item("Done") = True Then
-                            bLastQuestion = True
+                            bQuestionDone = True
                             cmdSolution.Enabled = False
                             cmdHint.Enabled = False
                             txUserSolution.EditMode = TXTextControl.EditMode.ReadOnly
@@ -311,7 +311,7 @@ Partial Public Class frmQuestion
                             TimeRemaining = CType(oDR.Item("TimeElapsed"), Integer)
                             lblTime.Text = "Time Elapsed:  " & ConvertTime(TimeRemaining)
                         Else
-                            bLastQuestion = False
+                            bQuestionDone = False
                             cmdSolution.Enabled = True
                             If oDR.Item("HasConcept") = True Then
                                 cmdHint.Enabled = True
@@ -347,7 +347,7 @@ Partial Public Class frmQuestion
 
                     ' The question is not done, so only the user's answer area is shown. lblBuffer
                     ' is moved to just below the lowest visible content.
-                    If bLastQuestion = False Then
+                    If bQuestionDone = False Then
                         lblScore.Visible = False
 
                         txCriteria01.Visible = False
@@ -888,7 +888,7 @@ Partial Public Class frmQuestion
                     If CurrentQuestion = 1 Then
                         cmdMovePrevious.Enabled = False
                         cmdMoveNext.Enabled = True
-                        bTemp = True
+                        bNextWrong = True
                     End If
 
                     ' =====================================================
@@ -897,16 +897,16 @@ Partial Public Class frmQuestion
                     If CurrentQuestion = TotalQuestions Then
                         cmdMovePrevious.Enabled = True
                         cmdMoveNext.Enabled = False
-                        bTemp = False
+                        bNextWrong = False
                     End If
 
-                    ' This result replaces the bTemp values set by the first and last question
+                    ' This result replaces the bNextWrong values set by the first and last question
                     ' checks above. Only this call, and the live-test case further down, decide
                     ' whether cmdMoveNextWrong is enabled.
                     If CheckForWrongAnswer() Then
-                        bTemp = True
+                        bNextWrong = True
                     Else
-                        bTemp = False
+                        bNextWrong = False
                     End If
 
                     '  Set correct/incorrect icons to invisible.
@@ -936,7 +936,7 @@ Partial Public Class frmQuestion
                             Timer1.Enabled = False
                             lblTime.Text = "Time Remaining:  " & ConvertTime(TimeRemaining)
                             If oDR.Item("Done") = True Then
-                                bLastQuestion = True
+                                bQuestionDone = True
                                 If oDR.Item("Correct") = True Then
                                     ' YourAnswer 0 to 6 places the icon beside optAnswer1 to
                                     ' optAnswer7. Any other value leaves the icon where it last
@@ -976,7 +976,7 @@ Partial Public Class frmQuestion
                                     picWrong.Visible = True
                                 End If
                             Else
-                                bLastQuestion = False
+                                bQuestionDone = False
                                 picCorrect.Visible = False
                                 picWrong.Visible = False
                             End If
@@ -992,13 +992,13 @@ Partial Public Class frmQuestion
                         Else
                             ' During a live test the next-wrong button is always disabled,
                             ' whatever CheckForWrongAnswer returned.
-                            bTemp = False
-                            bLastQuestion = False
+                            bNextWrong = False
+                            bQuestionDone = False
                             Timer1.Enabled = True
                             lblTime.Text = "Time Remaining:  " & ConvertTime(TimeRemaining)
                         End If
                     ElseIf oDR.Item("Done") = True Then
-                        bLastQuestion = True
+                        bQuestionDone = True
                         cmdSolution.Enabled = False
                         cmdHint.Enabled = False
                         If oDR.Item("Correct") = True Then
@@ -1049,7 +1049,7 @@ Partial Public Class frmQuestion
                         optAnswer6.Enabled = False
                         optAnswer7.Enabled = False
                     Else
-                        bLastQuestion = False
+                        bQuestionDone = False
                         cmdSolution.Enabled = True
                         If oDR.Item("HasConcept") = True Then
                             cmdHint.Enabled = True
@@ -1083,7 +1083,7 @@ Partial Public Class frmQuestion
 
                     ' The model solution is loaded and shown only for a question that is done or
                     ' being reviewed.
-                    If bLastQuestion = False Then
+                    If bQuestionDone = False Then
                         txSolution.Visible = False
                         cmdSoundBite.Visible = False
                     Else
@@ -1097,7 +1097,7 @@ Partial Public Class frmQuestion
                         txSolution.Height = txSolution.Size.Height + 50
                     End If
 
-                    If bTemp = True Then
+                    If bNextWrong = True Then
                         cmdMoveNextWrong.Enabled = True
                     Else
                         cmdMoveNextWrong.Enabled = False
