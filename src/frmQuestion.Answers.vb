@@ -643,7 +643,7 @@ Partial Public Class frmQuestion
                         sSQL = "Update " & strTableName & " set [YourAnswer] = " & iUserAnswer & " where [QuestionNumber] = " & CurrentQuestion
                     Else
                         ' Outside test mode the remaining time is saved along with the choice.
-                        ' [Done] is still not set here; only cmdSolution_Click_1 sets it.
+                        ' [Done] is still not set here; only cmdSolution_Click sets it.
                         sSQL = "Update " & strTableName & " set [YourAnswer] = " & iUserAnswer & ", [TimeElapsed] = '" & TimeRemaining & "' where [QuestionNumber] = " & CurrentQuestion
                     End If
 
@@ -748,7 +748,7 @@ Partial Public Class frmQuestion
 
 #Region "Show Solution and Calculate Score Button"
 
-    Private Sub cmdSolution_Click_1(sender As Object, e As EventArgs) Handles cmdSolution.Click
+    Private Sub cmdSolution_Click(sender As Object, e As EventArgs) Handles cmdSolution.Click
 
         'Create a connection to the bank database
         Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd

@@ -306,7 +306,7 @@ Partial Public Class frmQuestion
         Panel1.AutoScrollPosition = New System.Drawing.Point(Panel1.AutoScrollPosition.X, Panel1.AutoScrollPosition.Y * -1 + e.Delta * -1)
     End Sub
 
-    Private Sub chkCriteria01_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria01.CheckedChanged
+    Private Sub chkCriteria01_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria01.CheckedChanged
         'Keep track of each answer's score.
         If chkCriteria01.Checked = True Then
             ' The mark is the first character of the checkbox text, so each criterion's text must
@@ -321,7 +321,7 @@ Partial Public Class frmQuestion
         End If
     End Sub
 
-    Private Sub chkCriteria02_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria02.CheckedChanged
+    Private Sub chkCriteria02_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria02.CheckedChanged
         'Keep track of each answer's score.
         If chkCriteria02.Checked = True Then
             intScore = intScore + CDbl(Microsoft.VisualBasic.Left(chkCriteria02.Text, 1))
@@ -332,7 +332,7 @@ Partial Public Class frmQuestion
         End If
     End Sub
 
-    Private Sub chkCriteria03_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria03.CheckedChanged
+    Private Sub chkCriteria03_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria03.CheckedChanged
         'Keep track of each answer's score.
         If chkCriteria03.Checked = True Then
             intScore = intScore + CDbl(Microsoft.VisualBasic.Left(chkCriteria03.Text, 1))
@@ -343,7 +343,7 @@ Partial Public Class frmQuestion
         End If
     End Sub
 
-    Private Sub chkCriteria04_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria04.CheckedChanged
+    Private Sub chkCriteria04_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria04.CheckedChanged
         'Keep track of each answer's score.
         If chkCriteria04.Checked = True Then
             intScore = intScore + CDbl(Microsoft.VisualBasic.Left(chkCriteria04.Text, 1))
@@ -354,7 +354,7 @@ Partial Public Class frmQuestion
         End If
     End Sub
 
-    Private Sub chkCriteria05_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria05.CheckedChanged
+    Private Sub chkCriteria05_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria05.CheckedChanged
         'Keep track of each answer's score.
         If chkCriteria05.Checked = True Then
             intScore = intScore + CDbl(Microsoft.VisualBasic.Left(chkCriteria05.Text, 1))
@@ -365,7 +365,7 @@ Partial Public Class frmQuestion
         End If
     End Sub
 
-    Private Sub chkCriteria06_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria06.CheckedChanged
+    Private Sub chkCriteria06_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria06.CheckedChanged
         'Keep track of each answer's score.
         If chkCriteria06.Checked = True Then
             intScore = intScore + CDbl(Microsoft.VisualBasic.Left(chkCriteria06.Text, 1))
@@ -376,7 +376,7 @@ Partial Public Class frmQuestion
         End If
     End Sub
 
-    Private Sub chkCriteria07_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria07.CheckedChanged
+    Private Sub chkCriteria07_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria07.CheckedChanged
         'Keep track of each answer's score.
         If chkCriteria07.Checked = True Then
             intScore = intScore + CDbl(Microsoft.VisualBasic.Left(chkCriteria07.Text, 1))
@@ -387,7 +387,7 @@ Partial Public Class frmQuestion
         End If
     End Sub
 
-    Private Sub chkCriteria08_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria08.CheckedChanged
+    Private Sub chkCriteria08_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria08.CheckedChanged
         'Keep track of each answer's score.
         If chkCriteria08.Checked = True Then
             intScore = intScore + CDbl(Microsoft.VisualBasic.Left(chkCriteria08.Text, 1))
@@ -398,7 +398,7 @@ Partial Public Class frmQuestion
         End If
     End Sub
 
-    Private Sub chkCriteria09_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria09.CheckedChanged
+    Private Sub chkCriteria09_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria09.CheckedChanged
         'Keep track of each answer's score.
         If chkCriteria09.Checked = True Then
             intScore = intScore + CDbl(Microsoft.VisualBasic.Left(chkCriteria09.Text, 1))
@@ -409,7 +409,7 @@ Partial Public Class frmQuestion
         End If
     End Sub
 
-    Private Sub chkCriteria10_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria10.CheckedChanged
+    Private Sub chkCriteria10_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkCriteria10.CheckedChanged
         'Keep track of each answer's score.
         If chkCriteria10.Checked = True Then
             intScore = intScore + CDbl(Microsoft.VisualBasic.Left(chkCriteria10.Text, 1))

@@ -14,7 +14,7 @@ Public Class frmShowPFP
     Dim iCtrSearchResults As Integer = 0
     Dim strc As PDFSearchTextResultCollection = Nothing
 
-    Private Sub CloseToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuFileClose.Click
+    Private Sub mnuFileClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuFileClose.Click
         ' This only hides the form, so the document stays open and the form can be shown again.
         Me.Visible = False
     End Sub
