@@ -938,16 +938,13 @@ Partial Public Class frmQuestion
         Dim seconds As Integer = iTime Mod 60
         ' iTime minus seconds is always a multiple of 60, so this division is exact even though
         ' the type is Double.
-        Dim minutes As Double = (iTime - seconds) / 60
-        Dim hours As Integer = minutes Mod 60
-        Dim days As Integer = (minutes - hours) / 60
-        ' The value held in days is the whole number of hours and the value in hours is the
-        ' leftover minutes, so the arguments land as hour, minute, second. For example, 3725
-        ' seconds gives seconds 5, minutes 62, hours 2 and days 1, which formats as 01:02:05. An
-        ' input of 86400 or more makes the hour 24 or higher, and a negative input gives a
-        ' negative second; in both cases the Date constructor throws.
-        Dim myDate As New Date(1900, 1, 1, days.ToString, hours.ToString, seconds.ToString)
-        Return myDate.TimeOfDay.ToString
+        Dim totalMinutes As Double = (iTime - seconds) / 60
+        Dim minutes As Integer = totalMinutes Mod 60
+        Dim hours As Integer = (totalMinutes - minutes) / 60
+        ' For example, 3725 seconds gives 1 hour, 2 minutes and 5 seconds, which formats as
+        ' 01:02:05. An input of 86400 or more makes the hour 24 or higher, and a negative input
+        ' gives a negative second; in both cases the Date constructor throws.
+        Return New Date(1900, 1, 1, hours, minutes, seconds).TimeOfDay.ToString
 
     End Function
 #End Region
