@@ -50,20 +50,20 @@ Public Class frmMain
     ''' any failure, including a missing column or a value CInt cannot convert.
     ''' </summary>
     Private Function ResetTimer(ByVal strResetTime As String) As Integer
-        Dim ConnectionName As OleDbConnection = Nothing
+        Dim cnDatabase As OleDbConnection = Nothing
         Try
-            Dim strDBPath As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
+            Dim strConnection As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strFileName & ";User ID=Admin;Jet OLEDB:Database Password=" & BankPwd
 
-            ConnectionName = New OleDbConnection(strDBPath)
-            ConnectionName.Open()
-            Dim TheSourceSelectCommand As New OleDbCommand("SELECT * from tblSystem", ConnectionName)
-            Dim TheReadSource As OleDbDataReader
-            TheReadSource = TheSourceSelectCommand.ExecuteReader
+            cnDatabase = New OleDbConnection(strConnection)
+            cnDatabase.Open()
+            Dim cmdSelect As New OleDbCommand("SELECT * from tblSystem", cnDatabase)
+            Dim drReader As OleDbDataReader
+            drReader = cmdSelect.ExecuteReader
 
-            If TheReadSource.HasRows Then
-                TheReadSource.Read()
+            If drReader.HasRows Then
+                drReader.Read()
 
-                Return CInt(TheReadSource(strResetTime))
+                Return CInt(drReader(strResetTime))
             Else
                 MessageBox.Show("There has been an error reading the reset time field.", "Unable To Read Reset Time in ResetTimer")
                 Return -1
@@ -86,7 +86,7 @@ Public Class frmMain
 
             Return -1
         Finally
-            If ConnectionName IsNot Nothing Then ConnectionName.Close()
+            If cnDatabase IsNot Nothing Then cnDatabase.Close()
         End Try
     End Function
 

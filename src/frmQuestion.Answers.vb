@@ -136,9 +136,9 @@ Partial Public Class frmQuestion
             End If
 
             'Set the command object
-            Dim cmbAnswers As New OleDbCommand(sSQL, cnDatabase)
+            Dim cmdAnswers As New OleDbCommand(sSQL, cnDatabase)
             Dim drReader As OleDbDataReader
-            drReader = cmbAnswers.ExecuteReader
+            drReader = cmdAnswers.ExecuteReader
             ' The answer only reports whether at least one row matched, so no ORDER BY is needed.
             If drReader.HasRows = True Then
                 'If we find a match, let's get outta here
@@ -188,9 +188,9 @@ Partial Public Class frmQuestion
             sSQL = "SELECT * from " & strTableName & " where [Correct] = False and [Done] = True and [QuestionNumber] > " & CurrentQuestion
 
             'Set the command object
-            Dim cmbAnswers As New OleDbCommand(sSQL, cnDatabase)
+            Dim cmdAnswers As New OleDbCommand(sSQL, cnDatabase)
             Dim drReader As OleDbDataReader
-            drReader = cmbAnswers.ExecuteReader
+            drReader = cmdAnswers.ExecuteReader
             If drReader.HasRows = True Then
                 'If we find a match, let's get outta here
                 drReader.Close()
@@ -234,19 +234,19 @@ Partial Public Class frmQuestion
             cnDatabase.Open()
 
             'Declare the command
-            Dim cmbAnswers As OleDb.OleDbCommand
+            Dim cmdAnswers As OleDb.OleDbCommand
             If bTest = True Then
                 ' Ascending order makes the first row the nearest unanswered question after the
                 ' current one. In test mode a question counts as unanswered only if it is not done
                 ' and has no saved choice.
-                cmbAnswers = New OleDbCommand("SELECT * from " & strTableName & " where [Done] = False and [YourAnswer] = -1 and [QuestionNumber] > " & CurrentQuestion & " order by [QuestionNumber]", cnDatabase)
+                cmdAnswers = New OleDbCommand("SELECT * from " & strTableName & " where [Done] = False and [YourAnswer] = -1 and [QuestionNumber] > " & CurrentQuestion & " order by [QuestionNumber]", cnDatabase)
             Else
-                cmbAnswers = New OleDbCommand("SELECT * from " & strTableName & " where [Done] = False and [QuestionNumber] > " & CurrentQuestion & " order by [QuestionNumber]", cnDatabase)
+                cmdAnswers = New OleDbCommand("SELECT * from " & strTableName & " where [Done] = False and [QuestionNumber] > " & CurrentQuestion & " order by [QuestionNumber]", cnDatabase)
             End If
 
             'Execute the command and load the data
             Dim drReader As OleDbDataReader
-            drReader = cmbAnswers.ExecuteReader()
+            drReader = cmdAnswers.ExecuteReader()
 
             If drReader.HasRows Then
                 drReader.Read()
@@ -298,18 +298,18 @@ Partial Public Class frmQuestion
             cnDatabase.Open()
 
             'Declare the command
-            Dim cmbAnswers As OleDb.OleDbCommand
+            Dim cmdAnswers As OleDb.OleDbCommand
             If bTest = True Then
                 ' Descending order makes the first row the nearest unanswered question before the
                 ' current one.
-                cmbAnswers = New OleDbCommand("SELECT * from " & strTableName & " where [Done] = False and [YourAnswer] = -1 and [QuestionNumber] < " & CurrentQuestion & " order by [QuestionNumber] DESC", cnDatabase)
+                cmdAnswers = New OleDbCommand("SELECT * from " & strTableName & " where [Done] = False and [YourAnswer] = -1 and [QuestionNumber] < " & CurrentQuestion & " order by [QuestionNumber] DESC", cnDatabase)
             Else
-                cmbAnswers = New OleDbCommand("SELECT * from " & strTableName & " where [Done] = False and [QuestionNumber] < " & CurrentQuestion & " order by [QuestionNumber] DESC", cnDatabase)
+                cmdAnswers = New OleDbCommand("SELECT * from " & strTableName & " where [Done] = False and [QuestionNumber] < " & CurrentQuestion & " order by [QuestionNumber] DESC", cnDatabase)
             End If
 
             'Execute the command and load the data
             Dim drReader As OleDbDataReader
-            drReader = cmbAnswers.ExecuteReader()
+            drReader = cmdAnswers.ExecuteReader()
 
             If drReader.HasRows Then
                 drReader.Read()
@@ -361,11 +361,11 @@ Partial Public Class frmQuestion
             cnDatabase.Open()
 
             'Declare the command
-            Dim cmbAnswers As New OleDbCommand("SELECT * from " & strTableName & " where [Done] = True and [Correct] = False and [QuestionNumber] > " & CurrentQuestion & " order by [QuestionNumber]", cnDatabase)
+            Dim cmdAnswers As New OleDbCommand("SELECT * from " & strTableName & " where [Done] = True and [Correct] = False and [QuestionNumber] > " & CurrentQuestion & " order by [QuestionNumber]", cnDatabase)
 
             'Execute the command and load the data
             Dim drReader As OleDbDataReader
-            drReader = cmbAnswers.ExecuteReader()
+            drReader = cmdAnswers.ExecuteReader()
 
             If drReader.HasRows Then
                 drReader.Read()
@@ -496,16 +496,16 @@ Partial Public Class frmQuestion
                     txUserSolution.Save(bSolution, BinaryStreamType.InternalUnicodeFormat)
 
                     'We then record this in the bank record
-                    Dim sUpdate As New OleDbCommand("", cnDatabase)
+                    Dim cmdUpdate As New OleDbCommand("", cnDatabase)
 
                     'Record the user's stuff if NOT in test mode
                     If Not bTest Then
-                        sUpdate.CommandText = "Update " & strTableName & " set [Solution]=@UserSolution, [TimeElapsed]='" & TimeRemaining & "', [Check01]=@Check01, [Check02]=@Check02, [Check03]=@Check03, [Check04]=@Check04, [Check05]=@Check05, [Check06]=@Check06, [Check07]=@Check07, [Check08]=@Check08, [Check09]=@Check09, [Check10]=@Check10, [TotalMarks]=@TotalMarks where [QuestionNumber] = " & CurrentQuestion
+                        cmdUpdate.CommandText = "Update " & strTableName & " set [Solution]=@UserSolution, [TimeElapsed]='" & TimeRemaining & "', [Check01]=@Check01, [Check02]=@Check02, [Check03]=@Check03, [Check04]=@Check04, [Check05]=@Check05, [Check06]=@Check06, [Check07]=@Check07, [Check08]=@Check08, [Check09]=@Check09, [Check10]=@Check10, [TotalMarks]=@TotalMarks where [QuestionNumber] = " & CurrentQuestion
                         ' OleDb binds parameters by position, not by name. These AddWithValue
                         ' calls must stay in the same order as the @ placeholders in the
                         ' CommandText above: solution, the ten checks, then TotalMarks. Reordering
                         ' either side writes values into the wrong columns.
-                        sUpdate.Parameters.AddWithValue("@UserSolution", bSolution)
+                        cmdUpdate.Parameters.AddWithValue("@UserSolution", bSolution)
                         ' Each criterion box is stored as 1 when checked and 0 when not, as a
                         ' 16-bit integer.
                         Dim bCheck01 As Int16
@@ -514,74 +514,74 @@ Partial Public Class frmQuestion
                         Else
                             bCheck01 = 0
                         End If
-                        sUpdate.Parameters.AddWithValue("@Check01", bCheck01)
+                        cmdUpdate.Parameters.AddWithValue("@Check01", bCheck01)
                         Dim bCheck02 As Int16
                         If chkCriteria02.Checked Then
                             bCheck02 = 1
                         Else
                             bCheck02 = 0
                         End If
-                        sUpdate.Parameters.AddWithValue("@Check02", bCheck02)
+                        cmdUpdate.Parameters.AddWithValue("@Check02", bCheck02)
                         Dim bCheck03 As Int16
                         If chkCriteria03.Checked Then
                             bCheck03 = 1
                         Else
                             bCheck03 = 0
                         End If
-                        sUpdate.Parameters.AddWithValue("@Check03", bCheck03)
+                        cmdUpdate.Parameters.AddWithValue("@Check03", bCheck03)
                         Dim bCheck04 As Int16
                         If chkCriteria04.Checked Then
                             bCheck04 = 1
                         Else
                             bCheck04 = 0
                         End If
-                        sUpdate.Parameters.AddWithValue("@Check04", bCheck04)
+                        cmdUpdate.Parameters.AddWithValue("@Check04", bCheck04)
                         Dim bCheck05 As Int16
                         If chkCriteria05.Checked Then
                             bCheck05 = 1
                         Else
                             bCheck05 = 0
                         End If
-                        sUpdate.Parameters.AddWithValue("@Check05", bCheck05)
+                        cmdUpdate.Parameters.AddWithValue("@Check05", bCheck05)
                         Dim bCheck06 As Int16
                         If chkCriteria06.Checked Then
                             bCheck06 = 1
                         Else
                             bCheck06 = 0
                         End If
-                        sUpdate.Parameters.AddWithValue("@Check06", bCheck06)
+                        cmdUpdate.Parameters.AddWithValue("@Check06", bCheck06)
                         Dim bCheck07 As Int16
                         If chkCriteria07.Checked Then
                             bCheck07 = 1
                         Else
                             bCheck07 = 0
                         End If
-                        sUpdate.Parameters.AddWithValue("@Check07", bCheck07)
+                        cmdUpdate.Parameters.AddWithValue("@Check07", bCheck07)
                         Dim bCheck08 As Int16
                         If chkCriteria08.Checked Then
                             bCheck08 = 1
                         Else
                             bCheck08 = 0
                         End If
-                        sUpdate.Parameters.AddWithValue("@Check08", bCheck08)
+                        cmdUpdate.Parameters.AddWithValue("@Check08", bCheck08)
                         Dim bCheck09 As Int16
                         If chkCriteria09.Checked Then
                             bCheck09 = 1
                         Else
                             bCheck09 = 0
                         End If
-                        sUpdate.Parameters.AddWithValue("@Check09", bCheck09)
+                        cmdUpdate.Parameters.AddWithValue("@Check09", bCheck09)
                         Dim bCheck10 As Int16
                         If chkCriteria10.Checked Then
                             bCheck10 = 1
                         Else
                             bCheck10 = 0
                         End If
-                        sUpdate.Parameters.AddWithValue("@Check10", bCheck10)
+                        cmdUpdate.Parameters.AddWithValue("@Check10", bCheck10)
 
-                        sUpdate.Parameters.AddWithValue("@TotalMarks", intScore)
+                        cmdUpdate.Parameters.AddWithValue("@TotalMarks", intScore)
 
-                        sUpdate.ExecuteNonQuery()
+                        cmdUpdate.ExecuteNonQuery()
                     End If
 
                     cnDatabase.Close()
@@ -772,14 +772,14 @@ Partial Public Class frmQuestion
 
                 ' This SELECT only confirms that a record exists for CurrentQuestion before it is
                 ' overwritten. The row's values are not used.
-                Dim sGetData As New OleDbCommand("SELECT * from " & strTableName & " where [QuestionNumber] = " & CurrentQuestion, cnDatabase)
+                Dim cmdGetData As New OleDbCommand("SELECT * from " & strTableName & " where [QuestionNumber] = " & CurrentQuestion, cnDatabase)
                 Dim drReader As OleDbDataReader
-                drReader = sGetData.ExecuteReader()
+                drReader = cmdGetData.ExecuteReader()
 
                 If drReader.HasRows Then
                     'We've found our record
                     drReader.Read()
-                    ' The reader must be closed before sGetData is reused for the UPDATE, because
+                    ' The reader must be closed before cmdGetData is reused for the UPDATE, because
                     ' the connection cannot run another command while a reader is open on it.
                     drReader.Close()
 
@@ -789,9 +789,9 @@ Partial Public Class frmQuestion
                     txUserSolution.Save(bSolution, BinaryStreamType.InternalUnicodeFormat)
                     ' Setting [Done] = True removes this question from the unanswered searches.
                     ' The confirmation above warns that the answer then cannot be changed.
-                    sGetData.CommandText = "UPDATE " & strTableName & " Set [Solution]=@Solution, [Done]=True, [TimeElapsed]=" & TimeRemaining & " where [QuestionNumber] = " & CurrentQuestion
-                    sGetData.Parameters.AddWithValue("@Solution", bSolution)
-                    sGetData.ExecuteNonQuery()
+                    cmdGetData.CommandText = "UPDATE " & strTableName & " Set [Solution]=@Solution, [Done]=True, [TimeElapsed]=" & TimeRemaining & " where [QuestionNumber] = " & CurrentQuestion
+                    cmdGetData.Parameters.AddWithValue("@Solution", bSolution)
+                    cmdGetData.ExecuteNonQuery()
 
                     ' CurrentQuestion is not changed, so the LoadQuestion call below reloads the
                     ' same question number after it has been marked done.
@@ -859,9 +859,9 @@ Partial Public Class frmQuestion
 
                 'Search the database for the matching record that we need to compare the correct answer
                 'to the user's answer
-                Dim sGetData As New OleDbCommand("SELECT * from " & strTableName & " where [QuestionNumber] = " & CurrentQuestion, cnMultiple)
+                Dim cmdGetData As New OleDbCommand("SELECT * from " & strTableName & " where [QuestionNumber] = " & CurrentQuestion, cnMultiple)
                 Dim drReader As OleDbDataReader
-                drReader = sGetData.ExecuteReader()
+                drReader = cmdGetData.ExecuteReader()
 
                 ' [Answer] is compared with the 0-based option index. Both outcomes set [Done] =
                 ' True and differ only in [Correct]. The wrong-answer search relies on that pair,
@@ -878,8 +878,8 @@ Partial Public Class frmQuestion
 
                         'Update the record in the database to have done = true, correct = true, and put the user's answer into
                         'the database.
-                        sGetData.CommandText = "UPDATE " & strTableName & " Set [YourAnswer] = " & iUserAnswer & ", [Done] = True, [Correct] = True, [TimeElapsed] = " & TimeRemaining & " where [QuestionNumber] = " & CurrentQuestion
-                        sGetData.ExecuteNonQuery()
+                        cmdGetData.CommandText = "UPDATE " & strTableName & " Set [YourAnswer] = " & iUserAnswer & ", [Done] = True, [Correct] = True, [TimeElapsed] = " & TimeRemaining & " where [QuestionNumber] = " & CurrentQuestion
+                        cmdGetData.ExecuteNonQuery()
 
                     Else
                         'The answer is incorrect
@@ -887,8 +887,8 @@ Partial Public Class frmQuestion
 
                         'Update the record in the database to have done = true, correct = false, and put the user's answer into
                         'the database.
-                        sGetData.CommandText = "UPDATE " & strTableName & " Set [YourAnswer] = " & iUserAnswer & ", [Done] = True, [Correct] = False, [TimeElapsed] = " & TimeRemaining & " where [QuestionNumber] = " & CurrentQuestion
-                        sGetData.ExecuteNonQuery()
+                        cmdGetData.CommandText = "UPDATE " & strTableName & " Set [YourAnswer] = " & iUserAnswer & ", [Done] = True, [Correct] = False, [TimeElapsed] = " & TimeRemaining & " where [QuestionNumber] = " & CurrentQuestion
+                        cmdGetData.ExecuteNonQuery()
 
                     End If
 
