@@ -20,28 +20,28 @@ Partial Public Class frmReportCard
         Dim Total As Int16 = 0
         Dim Correct As Int16 = 0
 
-        ' Each xxxTotal counts completed banks in a subject and decides that subject's badge. The
+        ' Each xxxDone counts completed banks in a subject and decides that subject's badge. The
         ' matching totXxx and totXxxCorrect hold question sums for the subtotal labels. Mixing the
         ' two up changes both the badges and the percentages.
-        Dim TaxTotal As Int16 = 0
+        Dim TaxDone As Int16 = 0
         Dim totTaxCorrect As Int16 = 0
 
-        Dim InvestTotal As Int16 = 0
+        Dim InvestDone As Int16 = 0
         Dim totInvestCorrect As Int16 = 0
 
-        Dim RetireTotal As Int16 = 0
+        Dim RetireDone As Int16 = 0
         Dim totRetireCorrect As Int16 = 0
 
-        Dim RiskTotal As Int16 = 0
+        Dim RiskDone As Int16 = 0
         Dim totRiskCorrect As Int16 = 0
 
-        Dim EstateTotal As Int16 = 0
+        Dim EstateDone As Int16 = 0
         Dim totEstateCorrect As Int16 = 0
 
-        Dim BusinessTotal As Int16 = 0
+        Dim BusinessDone As Int16 = 0
         Dim totBusinessCorrect As Int16 = 0
 
-        Dim FinancialTotal As Int16 = 0
+        Dim FinancialDone As Int16 = 0
         Dim totFinancialCorrect As Int16 = 0
 
         ' The overall sums cover every completed bank from 1 to 34, including the three banks that
@@ -153,13 +153,11 @@ Partial Public Class frmReportCard
                 lblTbl04Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank4") = 2 Then
                     picTbl04.Visible = True
-                    TaxTotal = TaxTotal + 1
+                    TaxDone = TaxDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totTax = totTax + Total
-                    ' Visual Basic names are not case-sensitive, so totTAXCorrect here and in the
-                    ' other tax blocks is the same variable as totTaxCorrect declared above.
-                    totTAXCorrect = totTaxCorrect + Correct
+                    totTaxCorrect = totTaxCorrect + Correct
                 Else
                     picTbl04.Visible = False
                 End If
@@ -176,11 +174,11 @@ Partial Public Class frmReportCard
                 lblTbl05Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank5") = 2 Then
                     picTbl05.Visible = True
-                    TaxTotal = TaxTotal + 1
+                    TaxDone = TaxDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totTax = totTax + Total
-                    totTAXCorrect = totTaxCorrect + Correct
+                    totTaxCorrect = totTaxCorrect + Correct
                 Else
                     picTbl05.Visible = False
                 End If
@@ -197,11 +195,11 @@ Partial Public Class frmReportCard
                 lblTbl06Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank6") = 2 Then
                     picTbl06.Visible = True
-                    TaxTotal = TaxTotal + 1
+                    TaxDone = TaxDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totTax = totTax + Total
-                    totTAXCorrect = totTaxCorrect + Correct
+                    totTaxCorrect = totTaxCorrect + Correct
                 Else
                     picTbl06.Visible = False
                 End If
@@ -218,11 +216,11 @@ Partial Public Class frmReportCard
                 lblTbl07Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank7") = 2 Then
                     picTbl07.Visible = True
-                    TaxTotal = TaxTotal + 1
+                    TaxDone = TaxDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totTax = totTax + Total
-                    totTAXCorrect = totTaxCorrect + Correct
+                    totTaxCorrect = totTaxCorrect + Correct
                 Else
                     picTbl07.Visible = False
                 End If
@@ -239,11 +237,11 @@ Partial Public Class frmReportCard
                 lblTbl08Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank8") = 2 Then
                     picTbl08.Visible = True
-                    TaxTotal = TaxTotal + 1
+                    TaxDone = TaxDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totTax = totTax + Total
-                    totTAXCorrect = totTaxCorrect + Correct
+                    totTaxCorrect = totTaxCorrect + Correct
                 Else
                     picTbl08.Visible = False
                 End If
@@ -251,7 +249,7 @@ Partial Public Class frmReportCard
                 ' 5 is the number of tax banks (4 to 8). Adding or removing a tax bank means
                 ' changing this number. The badge is only ever set visible here, so when the count
                 ' falls short it keeps the visibility it already had.
-                If TaxTotal = 5 Then
+                If TaxDone = 5 Then
                     picTax.Visible = True
                 End If
 
@@ -267,7 +265,7 @@ Partial Public Class frmReportCard
                 lblTbl09Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank9") = 2 Then
                     picTbl09.Visible = True
-                    InvestTotal = InvestTotal + 1
+                    InvestDone = InvestDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totInvest = totInvest + Total
@@ -288,7 +286,7 @@ Partial Public Class frmReportCard
                 lblTbl10Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank10") = 2 Then
                     picTbl10.Visible = True
-                    InvestTotal = InvestTotal + 1
+                    InvestDone = InvestDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totInvest = totInvest + Total
@@ -309,7 +307,7 @@ Partial Public Class frmReportCard
                 lblTbl11Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank11") = 2 Then
                     picTbl11.Visible = True
-                    InvestTotal = InvestTotal + 1
+                    InvestDone = InvestDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totInvest = totInvest + Total
@@ -330,7 +328,7 @@ Partial Public Class frmReportCard
                 lblTbl12Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank12") = 2 Then
                     picTbl12.Visible = True
-                    InvestTotal = InvestTotal + 1
+                    InvestDone = InvestDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totInvest = totInvest + Total
@@ -351,7 +349,7 @@ Partial Public Class frmReportCard
                 lblTbl13Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank13") = 2 Then
                     picTbl13.Visible = True
-                    InvestTotal = InvestTotal + 1
+                    InvestDone = InvestDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totInvest = totInvest + Total
@@ -372,7 +370,7 @@ Partial Public Class frmReportCard
                 lblTbl14Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank14") = 2 Then
                     picTbl14.Visible = True
-                    InvestTotal = InvestTotal + 1
+                    InvestDone = InvestDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totInvest = totInvest + Total
@@ -393,7 +391,7 @@ Partial Public Class frmReportCard
                 lblTbl15Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank15") = 2 Then
                     picTbl15.Visible = True
-                    InvestTotal = InvestTotal + 1
+                    InvestDone = InvestDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totInvest = totInvest + Total
@@ -404,7 +402,7 @@ Partial Public Class frmReportCard
 
                 ' 7 is the number of investment banks (9 to 15), and it must be kept in step with
                 ' them. The badge is only ever turned on here.
-                If InvestTotal = 7 Then
+                If InvestDone = 7 Then
                     picInvest.Visible = True
                 End If
 
@@ -420,7 +418,7 @@ Partial Public Class frmReportCard
                 lblTbl16Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank16") = 2 Then
                     picTbl16.Visible = True
-                    RetireTotal = RetireTotal + 1
+                    RetireDone = RetireDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totRetire = totRetire + Total
@@ -441,7 +439,7 @@ Partial Public Class frmReportCard
                 lblTbl17Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank17") = 2 Then
                     picTbl17.Visible = True
-                    RetireTotal = RetireTotal + 1
+                    RetireDone = RetireDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totRetire = totRetire + Total
@@ -462,7 +460,7 @@ Partial Public Class frmReportCard
                 lblTbl18Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank18") = 2 Then
                     picTbl18.Visible = True
-                    RetireTotal = RetireTotal + 1
+                    RetireDone = RetireDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totRetire = totRetire + Total
@@ -483,7 +481,7 @@ Partial Public Class frmReportCard
                 lblTbl19Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank19") = 2 Then
                     picTbl19.Visible = True
-                    RetireTotal = RetireTotal + 1
+                    RetireDone = RetireDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totRetire = totRetire + Total
@@ -494,7 +492,7 @@ Partial Public Class frmReportCard
 
                 ' 4 is the number of retirement banks (16 to 19). The badge is only turned on when
                 ' all four have a status of 2.
-                If RetireTotal = 4 Then
+                If RetireDone = 4 Then
                     picRetire.Visible = True
                 End If
 
@@ -510,7 +508,7 @@ Partial Public Class frmReportCard
                 lblTbl20Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank20") = 2 Then
                     picTbl20.Visible = True
-                    RiskTotal = RiskTotal + 1
+                    RiskDone = RiskDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totRisk = totRisk + Total
@@ -531,7 +529,7 @@ Partial Public Class frmReportCard
                 lblTbl21Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank21") = 2 Then
                     picTbl21.Visible = True
-                    RiskTotal = RiskTotal + 1
+                    RiskDone = RiskDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totRisk = totRisk + Total
@@ -552,7 +550,7 @@ Partial Public Class frmReportCard
                 lblTbl22Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank22") = 2 Then
                     picTbl22.Visible = True
-                    RiskTotal = RiskTotal + 1
+                    RiskDone = RiskDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totRisk = totRisk + Total
@@ -573,7 +571,7 @@ Partial Public Class frmReportCard
                 lblTbl23Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank23") = 2 Then
                     picTbl23.Visible = True
-                    RiskTotal = RiskTotal + 1
+                    RiskDone = RiskDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totRisk = totRisk + Total
@@ -584,7 +582,7 @@ Partial Public Class frmReportCard
 
                 ' 4 is the number of risk banks (20 to 23). The badge is only turned on when all
                 ' of them are completed.
-                If RiskTotal = 4 Then
+                If RiskDone = 4 Then
                     picRisk.Visible = True
                 End If
 
@@ -600,7 +598,7 @@ Partial Public Class frmReportCard
                 lblTbl24Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank24") = 2 Then
                     picTbl24.Visible = True
-                    EstateTotal = EstateTotal + 1
+                    EstateDone = EstateDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totEstate = totEstate + Total
@@ -621,7 +619,7 @@ Partial Public Class frmReportCard
                 lblTbl25Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank25") = 2 Then
                     picTbl25.Visible = True
-                    EstateTotal = EstateTotal + 1
+                    EstateDone = EstateDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totEstate = totEstate + Total
@@ -642,7 +640,7 @@ Partial Public Class frmReportCard
                 lblTbl26Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank26") = 2 Then
                     picTbl26.Visible = True
-                    EstateTotal = EstateTotal + 1
+                    EstateDone = EstateDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totEstate = totEstate + Total
@@ -663,7 +661,7 @@ Partial Public Class frmReportCard
                 lblTbl27Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank27") = 2 Then
                     picTbl27.Visible = True
-                    EstateTotal = EstateTotal + 1
+                    EstateDone = EstateDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totEstate = totEstate + Total
@@ -684,7 +682,7 @@ Partial Public Class frmReportCard
                 lblTbl28Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank28") = 2 Then
                     picTbl28.Visible = True
-                    EstateTotal = EstateTotal + 1
+                    EstateDone = EstateDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totEstate = totEstate + Total
@@ -695,7 +693,7 @@ Partial Public Class frmReportCard
 
                 ' 5 is the number of estate banks (24 to 28), and it must change whenever that
                 ' range changes.
-                If EstateTotal = 5 Then
+                If EstateDone = 5 Then
                     picEstate.Visible = True
                 End If
 
@@ -711,7 +709,7 @@ Partial Public Class frmReportCard
                 lblTbl29Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank29") = 2 Then
                     picTbl29.Visible = True
-                    BusinessTotal = BusinessTotal + 1
+                    BusinessDone = BusinessDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totBusiness = totBusiness + Total
@@ -732,7 +730,7 @@ Partial Public Class frmReportCard
                 lblTbl30Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank30") = 2 Then
                     picTbl30.Visible = True
-                    BusinessTotal = BusinessTotal + 1
+                    BusinessDone = BusinessDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totBusiness = totBusiness + Total
@@ -753,7 +751,7 @@ Partial Public Class frmReportCard
                 lblTbl31Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank31") = 2 Then
                     picTbl31.Visible = True
-                    BusinessTotal = BusinessTotal + 1
+                    BusinessDone = BusinessDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totBusiness = totBusiness + Total
@@ -774,7 +772,7 @@ Partial Public Class frmReportCard
                 lblTbl32Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank32") = 2 Then
                     picTbl32.Visible = True
-                    BusinessTotal = BusinessTotal + 1
+                    BusinessDone = BusinessDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totBusiness = totBusiness + Total
@@ -785,7 +783,7 @@ Partial Public Class frmReportCard
 
                 ' 4 is the number of business banks (29 to 32). The badge is only turned on when
                 ' all of them are completed.
-                If BusinessTotal = 4 Then
+                If BusinessDone = 4 Then
                     picBusiness.Visible = True
                 End If
 
@@ -801,7 +799,7 @@ Partial Public Class frmReportCard
                 lblTbl33Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank33") = 2 Then
                     picTbl33.Visible = True
-                    FinancialTotal = FinancialTotal + 1
+                    FinancialDone = FinancialDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totFinancial = totFinancial + Total
@@ -822,7 +820,7 @@ Partial Public Class frmReportCard
                 lblTbl34Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank34") = 2 Then
                     picTbl34.Visible = True
-                    FinancialTotal = FinancialTotal + 1
+                    FinancialDone = FinancialDone + 1
                     FinalTotal = FinalTotal + Total
                     FinalCorrect = FinalCorrect + Correct
                     totFinancial = totFinancial + Total
@@ -832,7 +830,7 @@ Partial Public Class frmReportCard
                 End If
 
                 ' 2 is the number of financial banks (33 and 34).
-                If FinancialTotal = 2 Then
+                If FinancialDone = 2 Then
                     picFinancial.Visible = True
                 End If
 
