@@ -18,15 +18,15 @@ Public Class frmReportCard2
         ' Every count is a Short. Each field must be a non-null number from -32768 to 32767. A
         ' null or non-numeric field throws, and so does a running total past 32767 under default
         ' overflow checking. The exception goes to the GT013 report.
-        Dim pptTabEnabled As Short = 0
-        Dim pptTabCorrect As Short = 0
-        Dim pptTotalEnabled As Short = 0
-        Dim pptTotalCorrect As Short = 0
+        Dim Total As Short = 0
+        Dim Correct As Short = 0
+        Dim FinalTotal As Short = 0
+        Dim FinalCorrect As Short = 0
 
-        Dim pptTotalMCEnabled As Short = 0
-        Dim pptTotalMCCorrect As Short = 0
-        Dim pptTotalCREnabled As Short = 0
-        Dim pptTotalCRCorrect As Short = 0
+        Dim MCTotal As Short = 0
+        Dim MCCorrect As Short = 0
+        Dim CRTotal As Short = 0
+        Dim CRCorrect As Short = 0
 
         ' The Jet 4.0 provider is only available to 32-bit processes, so conn.Open needs the
         ' program to run as 32-bit. The .mdb file is expected in the Files folder beside the
@@ -49,406 +49,406 @@ Public Class frmReportCard2
             ' designer default.
             If dtrCount.HasRows Then
                 dtrCount.Read()
-                '--- Determine the TAB numbers.
-                pptTabEnabled = dtrCount("tblBank1Total")
-                pptTabCorrect = dtrCount("tblBank1Correct")
+                '--- Determine the bank numbers.
+                Total = dtrCount("tblBank1Total")
+                Correct = dtrCount("tblBank1Correct")
 
-                lblTbl01Score.Text = pptTabCorrect & "/" & pptTabEnabled
+                lblTbl01Score.Text = Correct & "/" & Total
                 ' "/" on two Shorts gives a Double, so the ratio is not truncated. It is rounded
                 ' to two places before scaling, giving whole percents: 2 of 3 gives 0.67, shown as
                 ' "67%".
-                lblTbl01Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl01Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 ' Status 2 marks the bank complete. Only then is its checkmark shown and its
                 ' counts added to the totals. The score and percentage above are shown whatever
                 ' the status.
                 If dtrCount("tblBank1") = 2 Then
                     picTbl01.Visible = True
                     ' These additions must stay inside each bank's block, because the next bank's
-                    ' read overwrites pptTabEnabled and pptTabCorrect.
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    ' read overwrites Total and Correct.
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
                     ' Banks 1 to 9 count toward the multiple-choice total, matching the left
                     ' column of the form.
-                    pptTotalMCEnabled = pptTotalMCEnabled + pptTabEnabled
-                    pptTotalMCCorrect = pptTotalMCCorrect + pptTabCorrect
+                    MCTotal = MCTotal + Total
+                    MCCorrect = MCCorrect + Correct
                 Else
                     picTbl01.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank2Total")
-                pptTabCorrect = dtrCount("tblBank2Correct")
+                Total = dtrCount("tblBank2Total")
+                Correct = dtrCount("tblBank2Correct")
 
-                lblTbl02Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl02Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl02Score.Text = Correct & "/" & Total
+                lblTbl02Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank2") = 2 Then
                     picTbl02.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalMCEnabled = pptTotalMCEnabled + pptTabEnabled
-                    pptTotalMCCorrect = pptTotalMCCorrect + pptTabCorrect
+                    MCTotal = MCTotal + Total
+                    MCCorrect = MCCorrect + Correct
                 Else
                     picTbl02.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank3Total")
-                pptTabCorrect = dtrCount("tblBank3Correct")
+                Total = dtrCount("tblBank3Total")
+                Correct = dtrCount("tblBank3Correct")
 
-                lblTbl03Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl03Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl03Score.Text = Correct & "/" & Total
+                lblTbl03Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank3") = 2 Then
                     picTbl03.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalMCEnabled = pptTotalMCEnabled + pptTabEnabled
-                    pptTotalMCCorrect = pptTotalMCCorrect + pptTabCorrect
+                    MCTotal = MCTotal + Total
+                    MCCorrect = MCCorrect + Correct
                 Else
                     picTbl03.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank4Total")
-                pptTabCorrect = dtrCount("tblBank4Correct")
+                Total = dtrCount("tblBank4Total")
+                Correct = dtrCount("tblBank4Correct")
 
-                lblTbl04Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl04Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl04Score.Text = Correct & "/" & Total
+                lblTbl04Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank4") = 2 Then
                     picTbl04.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalMCEnabled = pptTotalMCEnabled + pptTabEnabled
-                    pptTotalMCCorrect = pptTotalMCCorrect + pptTabCorrect
+                    MCTotal = MCTotal + Total
+                    MCCorrect = MCCorrect + Correct
                 Else
                     picTbl04.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank5Total")
-                pptTabCorrect = dtrCount("tblBank5Correct")
+                Total = dtrCount("tblBank5Total")
+                Correct = dtrCount("tblBank5Correct")
 
-                lblTbl05Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl05Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl05Score.Text = Correct & "/" & Total
+                lblTbl05Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank5") = 2 Then
                     picTbl05.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalMCEnabled = pptTotalMCEnabled + pptTabEnabled
-                    pptTotalMCCorrect = pptTotalMCCorrect + pptTabCorrect
+                    MCTotal = MCTotal + Total
+                    MCCorrect = MCCorrect + Correct
                 Else
                     picTbl05.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank6Total")
-                pptTabCorrect = dtrCount("tblBank6Correct")
+                Total = dtrCount("tblBank6Total")
+                Correct = dtrCount("tblBank6Correct")
 
-                lblTbl06Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl06Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl06Score.Text = Correct & "/" & Total
+                lblTbl06Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank6") = 2 Then
                     picTbl06.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalMCEnabled = pptTotalMCEnabled + pptTabEnabled
-                    pptTotalMCCorrect = pptTotalMCCorrect + pptTabCorrect
+                    MCTotal = MCTotal + Total
+                    MCCorrect = MCCorrect + Correct
                 Else
                     picTbl06.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank7Total")
-                pptTabCorrect = dtrCount("tblBank7Correct")
+                Total = dtrCount("tblBank7Total")
+                Correct = dtrCount("tblBank7Correct")
 
-                lblTbl07Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl07Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl07Score.Text = Correct & "/" & Total
+                lblTbl07Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank7") = 2 Then
                     picTbl07.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalMCEnabled = pptTotalMCEnabled + pptTabEnabled
-                    pptTotalMCCorrect = pptTotalMCCorrect + pptTabCorrect
+                    MCTotal = MCTotal + Total
+                    MCCorrect = MCCorrect + Correct
                 Else
                     picTbl07.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank8Total")
-                pptTabCorrect = dtrCount("tblBank8Correct")
+                Total = dtrCount("tblBank8Total")
+                Correct = dtrCount("tblBank8Correct")
 
-                lblTbl08Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl08Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl08Score.Text = Correct & "/" & Total
+                lblTbl08Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank8") = 2 Then
                     picTbl08.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalMCEnabled = pptTotalMCEnabled + pptTabEnabled
-                    pptTotalMCCorrect = pptTotalMCCorrect + pptTabCorrect
+                    MCTotal = MCTotal + Total
+                    MCCorrect = MCCorrect + Correct
                 Else
                     picTbl08.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank9Total")
-                pptTabCorrect = dtrCount("tblBank9Correct")
+                Total = dtrCount("tblBank9Total")
+                Correct = dtrCount("tblBank9Correct")
 
-                lblTbl09Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl09Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl09Score.Text = Correct & "/" & Total
+                lblTbl09Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank9") = 2 Then
                     picTbl09.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalMCEnabled = pptTotalMCEnabled + pptTabEnabled
-                    pptTotalMCCorrect = pptTotalMCCorrect + pptTabCorrect
+                    MCTotal = MCTotal + Total
+                    MCCorrect = MCCorrect + Correct
                 Else
                     picTbl09.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank10Total")
-                pptTabCorrect = dtrCount("tblBank10Correct")
+                Total = dtrCount("tblBank10Total")
+                Correct = dtrCount("tblBank10Correct")
 
-                lblTbl10Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl10Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl10Score.Text = Correct & "/" & Total
+                lblTbl10Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank10") = 2 Then
                     picTbl10.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
                     ' Banks 10 to 22 count toward the constructed-response total instead, matching
                     ' the right column.
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl10.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank11Total")
-                pptTabCorrect = dtrCount("tblBank11Correct")
+                Total = dtrCount("tblBank11Total")
+                Correct = dtrCount("tblBank11Correct")
 
-                lblTbl11Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl11Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl11Score.Text = Correct & "/" & Total
+                lblTbl11Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank11") = 2 Then
                     picTbl11.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl11.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank12Total")
-                pptTabCorrect = dtrCount("tblBank12Correct")
+                Total = dtrCount("tblBank12Total")
+                Correct = dtrCount("tblBank12Correct")
 
-                lblTbl12Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl12Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl12Score.Text = Correct & "/" & Total
+                lblTbl12Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank12") = 2 Then
                     picTbl12.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl12.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank13Total")
-                pptTabCorrect = dtrCount("tblBank13Correct")
+                Total = dtrCount("tblBank13Total")
+                Correct = dtrCount("tblBank13Correct")
 
-                lblTbl13Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl13Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl13Score.Text = Correct & "/" & Total
+                lblTbl13Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank13") = 2 Then
                     picTbl13.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl13.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank14Total")
-                pptTabCorrect = dtrCount("tblBank14Correct")
+                Total = dtrCount("tblBank14Total")
+                Correct = dtrCount("tblBank14Correct")
 
-                lblTbl14Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl14Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl14Score.Text = Correct & "/" & Total
+                lblTbl14Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank14") = 2 Then
                     picTbl14.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl14.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank15Total")
-                pptTabCorrect = dtrCount("tblBank15Correct")
+                Total = dtrCount("tblBank15Total")
+                Correct = dtrCount("tblBank15Correct")
 
-                lblTbl15Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl15Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl15Score.Text = Correct & "/" & Total
+                lblTbl15Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank15") = 2 Then
                     picTbl15.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl15.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank16Total")
-                pptTabCorrect = dtrCount("tblBank16Correct")
+                Total = dtrCount("tblBank16Total")
+                Correct = dtrCount("tblBank16Correct")
 
-                lblTbl16Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl16Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl16Score.Text = Correct & "/" & Total
+                lblTbl16Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank16") = 2 Then
                     picTbl16.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl16.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank17Total")
-                pptTabCorrect = dtrCount("tblBank17Correct")
+                Total = dtrCount("tblBank17Total")
+                Correct = dtrCount("tblBank17Correct")
 
-                lblTbl17Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl17Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl17Score.Text = Correct & "/" & Total
+                lblTbl17Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank17") = 2 Then
                     picTbl17.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl17.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank18Total")
-                pptTabCorrect = dtrCount("tblBank18Correct")
+                Total = dtrCount("tblBank18Total")
+                Correct = dtrCount("tblBank18Correct")
 
-                lblTbl18Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl18Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl18Score.Text = Correct & "/" & Total
+                lblTbl18Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank18") = 2 Then
                     picTbl18.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl18.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank19Total")
-                pptTabCorrect = dtrCount("tblBank19Correct")
+                Total = dtrCount("tblBank19Total")
+                Correct = dtrCount("tblBank19Correct")
 
-                lblTbl19Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl19Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl19Score.Text = Correct & "/" & Total
+                lblTbl19Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank19") = 2 Then
                     picTbl19.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl19.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank20Total")
-                pptTabCorrect = dtrCount("tblBank20Correct")
+                Total = dtrCount("tblBank20Total")
+                Correct = dtrCount("tblBank20Correct")
 
-                lblTbl20Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl20Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl20Score.Text = Correct & "/" & Total
+                lblTbl20Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank20") = 2 Then
                     picTbl20.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl20.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank21Total")
-                pptTabCorrect = dtrCount("tblBank21Correct")
+                Total = dtrCount("tblBank21Total")
+                Correct = dtrCount("tblBank21Correct")
 
-                lblTbl21Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl21Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl21Score.Text = Correct & "/" & Total
+                lblTbl21Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank21") = 2 Then
                     picTbl21.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl21.Visible = False
                 End If
 
-                pptTabEnabled = dtrCount("tblBank22Total")
-                pptTabCorrect = dtrCount("tblBank22Correct")
+                Total = dtrCount("tblBank22Total")
+                Correct = dtrCount("tblBank22Correct")
 
-                lblTbl22Score.Text = pptTabCorrect & "/" & pptTabEnabled
-                lblTbl22Grade.Text = Math.Round(pptTabCorrect / pptTabEnabled, 2) * 100 & "%"
+                lblTbl22Score.Text = Correct & "/" & Total
+                lblTbl22Grade.Text = Math.Round(Correct / Total, 2) * 100 & "%"
                 If dtrCount("tblBank22") = 2 Then
                     picTbl22.Visible = True
-                    pptTotalEnabled = pptTotalEnabled + pptTabEnabled
-                    pptTotalCorrect = pptTotalCorrect + pptTabCorrect
+                    FinalTotal = FinalTotal + Total
+                    FinalCorrect = FinalCorrect + Correct
 
-                    pptTotalCREnabled = pptTotalCREnabled + pptTabEnabled
-                    pptTotalCRCorrect = pptTotalCRCorrect + pptTabCorrect
+                    CRTotal = CRTotal + Total
+                    CRCorrect = CRCorrect + Correct
                 Else
                     picTbl22.Visible = False
                 End If
 
                 ' A section total of zero means no bank in that section is complete. "0%" is shown
                 ' instead of dividing.
-                lblMCTotal.Text = pptTotalMCCorrect & "/" & pptTotalMCEnabled
-                If pptTotalMCEnabled = 0 Then
+                lblMCTotal.Text = MCCorrect & "/" & MCTotal
+                If MCTotal = 0 Then
                     lblMCGrade.Text = "0%"
                 Else
-                    lblMCGrade.Text = Math.Round(pptTotalMCCorrect / pptTotalMCEnabled, 2) * 100 & "%"
+                    lblMCGrade.Text = Math.Round(MCCorrect / MCTotal, 2) * 100 & "%"
                 End If
 
-                lblCRTotal.Text = pptTotalCRCorrect & "/" & pptTotalCREnabled
-                If pptTotalCREnabled = 0 Then
+                lblCRTotal.Text = CRCorrect & "/" & CRTotal
+                If CRTotal = 0 Then
                     lblCRGrade.Text = "0%"
                 Else
-                    lblCRGrade.Text = Math.Round(pptTotalCRCorrect / pptTotalCREnabled, 2) * 100 & "%"
+                    lblCRGrade.Text = Math.Round(CRCorrect / CRTotal, 2) * 100 & "%"
                 End If
 
                 ' The overall figure sums only completed banks from both sections. A completed
                 ' 40/50 multiple-choice bank and a 10/20 constructed-response bank give 50/70,
                 ' then 0.71, shown as "71%".
-                lblFinalTotal.Text = pptTotalCorrect & "/" & pptTotalEnabled
-                If pptTotalEnabled = 0 Then
+                lblFinalTotal.Text = FinalCorrect & "/" & FinalTotal
+                If FinalTotal = 0 Then
                     lblFinalScore.Text = "0%"
                 Else
-                    lblFinalScore.Text = Math.Round(pptTotalCorrect / pptTotalEnabled, 2) * 100 & "%"
+                    lblFinalScore.Text = Math.Round(FinalCorrect / FinalTotal, 2) * 100 & "%"
                 End If
 
                 ' The comment thresholds compare the already rounded percent: 75 and up, 60, 50,
                 ' then below 50. A ratio of 0.7496 rounds to 0.75, so it still earns "Excellent
                 ' Work!".
-                Dim dblNumber As Double = Math.Round(pptTotalCorrect / pptTotalEnabled, 2) * 100
-                If dblNumber >= 75 Then
+                Dim finalGrade As Double = Math.Round(FinalCorrect / FinalTotal, 2) * 100
+                If finalGrade >= 75 Then
                     lblComment.Text = "Excellent Work!"
-                ElseIf dblNumber >= 60 Then
+                ElseIf finalGrade >= 60 Then
                     lblComment.Text = "Good Job!"
-                ElseIf dblNumber >= 50 Then
+                ElseIf finalGrade >= 50 Then
                     lblComment.Text = "Not Bad!"
                 Else
                     lblComment.Text = "Keep Trying!"
