@@ -51,8 +51,8 @@ Public Class frmDisplayOptions
                 Next
 
                 'Strip away the background colour and brackets to get 'Control' string
-                strColour = dbReader("BackgroundColour").ToString.Substring(CInt(dbReader("BackgroundColour").ToString.IndexOf("[")) + 1)
-                strColour = CStr(strColour).Substring(0, CStr(strColour).Length - 1)
+                strColour = dbReader("BackgroundColour").ToString.Substring(dbReader("BackgroundColour").ToString.IndexOf("[") + 1)
+                strColour = strColour.Substring(0, strColour.Length - 1)
             End If
 
             dbReader.Close()

@@ -47,7 +47,7 @@ Public Class frmMain
 
     ''' <summary>
     ''' Returns the named column of the first row of tblSystem as an Integer. -1 means no row, or
-    ''' any failure, including a missing column or a value CInt cannot convert.
+    ''' any failure, including a missing column or a value that does not convert to an Integer.
     ''' </summary>
     Private Function ResetTimer(ByVal strResetTime As String) As Integer
         Dim cnDatabase As OleDbConnection = Nothing
@@ -63,7 +63,7 @@ Public Class frmMain
             If drReader.HasRows Then
                 drReader.Read()
 
-                Return CInt(drReader(strResetTime))
+                Return drReader(strResetTime)
             Else
                 MessageBox.Show("There has been an error reading the reset time field.", "Unable To Read Reset Time in ResetTimer")
                 Return -1

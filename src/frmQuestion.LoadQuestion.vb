@@ -300,15 +300,16 @@ Partial Public Class frmQuestion
                     '  Punch in right answer and messages if the
                     '  user has it correctly.
                     If bTest = False Then
-                        ' A Done row must hold a TimeElapsed value. A DBNull there makes CType
-                        ' throw, and the load ends in the Catch block with the form half updated.
+                        ' A Done row must hold a TimeElapsed value. A DBNull there makes the
+                        ' conversion throw, and the load ends in the Catch block with the form half
+                        ' updated.
                         If oDR.Item("Done") = True Then
                             bQuestionDone = True
                             cmdSolution.Enabled = False
                             cmdHint.Enabled = False
                             txUserSolution.EditMode = TXTextControl.EditMode.ReadOnly
                             Timer1.Enabled = False
-                            TimeRemaining = CType(oDR.Item("TimeElapsed"), Integer)
+                            TimeRemaining = oDR.Item("TimeElapsed")
                             lblTime.Text = "Time Elapsed:  " & ConvertTime(TimeRemaining)
                         Else
                             bQuestionDone = False
@@ -337,7 +338,7 @@ Partial Public Class frmQuestion
                                     ' =====================================================
                                     '  Otherwise carry on from the time
                                     '  already spent on the question.
-                                    TimeRemaining = CType(oDR.Item("TimeElapsed"), Integer)
+                                    TimeRemaining = oDR.Item("TimeElapsed")
                                 End If
                                 Timer1.Enabled = True
                                 lblTime.Text = "Time Elapsed:  " & ConvertTime(TimeRemaining)
@@ -1038,8 +1039,8 @@ Partial Public Class frmQuestion
                         End If
                         Timer1.Enabled = False
                         ' As with written answers, a Done row needs a non-null TimeElapsed, or the
-                        ' cast throws into the Catch block.
-                        TimeRemaining = CType(oDR.Item("TimeElapsed"), Integer)
+                        ' conversion throws into the Catch block.
+                        TimeRemaining = oDR.Item("TimeElapsed")
                         lblTime.Text = "Time Elapsed:  " & ConvertTime(TimeRemaining)
                         optAnswer1.Enabled = False
                         optAnswer2.Enabled = False
@@ -1074,7 +1075,7 @@ Partial Public Class frmQuestion
                                 ' =====================================================
                                 '  Otherwise carry on from the time
                                 '  already spent on the question.
-                                TimeRemaining = CType(oDR.Item("TimeElapsed"), Integer)
+                                TimeRemaining = oDR.Item("TimeElapsed")
                             End If
                             Timer1.Enabled = True
                             lblTime.Text = "Time Elapsed:  " & ConvertTime(TimeRemaining)

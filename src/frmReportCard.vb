@@ -75,12 +75,12 @@ Partial Public Class frmReportCard
                 '   TABLE  01  METHODOLOGY
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank1Total"), Int16)
+                Total = rdr("tblBank1Total")
                 ' The columns are read by name, so a missing column throws. A value above 32767
                 ' fails the conversion to Int16, and a null column comes back as DBNull, which
                 ' cannot be converted either. Every one of these failures ends in the Catch block,
                 ' and the rest of the card stays unfilled.
-                Correct = CType(rdr("tblBank1Correct"), Int16)
+                Correct = rdr("tblBank1Correct")
                 ' The score and percent are written for every bank, whatever its status. An
                 ' unfinished bank still shows its numbers but adds nothing to the subtotals or to
                 ' the overall figure.
@@ -111,8 +111,8 @@ Partial Public Class frmReportCard
                 '   TABLE  02  BASIC CONCEPTS
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank2Total"), Int16)
-                Correct = CType(rdr("tblBank2Correct"), Int16)
+                Total = rdr("tblBank2Total")
+                Correct = rdr("tblBank2Correct")
                 lblTbl02Score.Text = Correct & "/" & Total
                 lblTbl02Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank2") = 2 Then
@@ -129,8 +129,8 @@ Partial Public Class frmReportCard
                 '   TABLE  03  INCOME 
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank3Total"), Int16)
-                Correct = CType(rdr("tblBank3Correct"), Int16)
+                Total = rdr("tblBank3Total")
+                Correct = rdr("tblBank3Correct")
                 lblTbl03Score.Text = Correct & "/" & Total
                 lblTbl03Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank3") = 2 Then
@@ -147,8 +147,8 @@ Partial Public Class frmReportCard
                 '   TABLE  04  INCOME TAX 
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank4Total"), Int16)
-                Correct = CType(rdr("tblBank4Correct"), Int16)
+                Total = rdr("tblBank4Total")
+                Correct = rdr("tblBank4Correct")
                 lblTbl04Score.Text = Correct & "/" & Total
                 lblTbl04Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank4") = 2 Then
@@ -168,8 +168,8 @@ Partial Public Class frmReportCard
                 '   TABLE  05  REAL ESTATE TAX
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank5Total"), Int16)
-                Correct = CType(rdr("tblBank5Correct"), Int16)
+                Total = rdr("tblBank5Total")
+                Correct = rdr("tblBank5Correct")
                 lblTbl05Score.Text = Correct & "/" & Total
                 lblTbl05Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank5") = 2 Then
@@ -189,8 +189,8 @@ Partial Public Class frmReportCard
                 '   TABLE  06  RETIREMENT TAX
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank6Total"), Int16)
-                Correct = CType(rdr("tblBank6Correct"), Int16)
+                Total = rdr("tblBank6Total")
+                Correct = rdr("tblBank6Correct")
                 lblTbl06Score.Text = Correct & "/" & Total
                 lblTbl06Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank6") = 2 Then
@@ -210,8 +210,8 @@ Partial Public Class frmReportCard
                 '   TABLE  07  BUSINESS TAX
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank7Total"), Int16)
-                Correct = CType(rdr("tblBank7Correct"), Int16)
+                Total = rdr("tblBank7Total")
+                Correct = rdr("tblBank7Correct")
                 lblTbl07Score.Text = Correct & "/" & Total
                 lblTbl07Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank7") = 2 Then
@@ -231,8 +231,8 @@ Partial Public Class frmReportCard
                 '   TABLE  08  OTHERS TAX
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank8Total"), Int16)
-                Correct = CType(rdr("tblBank8Correct"), Int16)
+                Total = rdr("tblBank8Total")
+                Correct = rdr("tblBank8Correct")
                 lblTbl08Score.Text = Correct & "/" & Total
                 lblTbl08Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank8") = 2 Then
@@ -259,8 +259,8 @@ Partial Public Class frmReportCard
                 '   TABLE  09  INVESTMENT 1
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank9Total"), Int16)
-                Correct = CType(rdr("tblBank9Correct"), Int16)
+                Total = rdr("tblBank9Total")
+                Correct = rdr("tblBank9Correct")
                 lblTbl09Score.Text = Correct & "/" & Total
                 lblTbl09Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank9") = 2 Then
@@ -280,8 +280,8 @@ Partial Public Class frmReportCard
                 '   TABLE  10  INVESTMENT 2
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank10Total"), Int16)
-                Correct = CType(rdr("tblBank10Correct"), Int16)
+                Total = rdr("tblBank10Total")
+                Correct = rdr("tblBank10Correct")
                 lblTbl10Score.Text = Correct & "/" & Total
                 lblTbl10Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank10") = 2 Then
@@ -301,8 +301,8 @@ Partial Public Class frmReportCard
                 '   TABLE  11  INVESTMENT 3
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank11Total"), Int16)
-                Correct = CType(rdr("tblBank11Correct"), Int16)
+                Total = rdr("tblBank11Total")
+                Correct = rdr("tblBank11Correct")
                 lblTbl11Score.Text = Correct & "/" & Total
                 lblTbl11Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank11") = 2 Then
@@ -322,8 +322,8 @@ Partial Public Class frmReportCard
                 '   TABLE  12  INVESTMENT 4
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank12Total"), Int16)
-                Correct = CType(rdr("tblBank12Correct"), Int16)
+                Total = rdr("tblBank12Total")
+                Correct = rdr("tblBank12Correct")
                 lblTbl12Score.Text = Correct & "/" & Total
                 lblTbl12Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank12") = 2 Then
@@ -343,8 +343,8 @@ Partial Public Class frmReportCard
                 '   TABLE  13  INVESTMENT 5
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank13Total"), Int16)
-                Correct = CType(rdr("tblBank13Correct"), Int16)
+                Total = rdr("tblBank13Total")
+                Correct = rdr("tblBank13Correct")
                 lblTbl13Score.Text = Correct & "/" & Total
                 lblTbl13Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank13") = 2 Then
@@ -364,8 +364,8 @@ Partial Public Class frmReportCard
                 '   TABLE  14  INVESTMENT 6
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank14Total"), Int16)
-                Correct = CType(rdr("tblBank14Correct"), Int16)
+                Total = rdr("tblBank14Total")
+                Correct = rdr("tblBank14Correct")
                 lblTbl14Score.Text = Correct & "/" & Total
                 lblTbl14Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank14") = 2 Then
@@ -385,8 +385,8 @@ Partial Public Class frmReportCard
                 '   TABLE  15  INVESTMENT 7
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank15Total"), Int16)
-                Correct = CType(rdr("tblBank15Correct"), Int16)
+                Total = rdr("tblBank15Total")
+                Correct = rdr("tblBank15Correct")
                 lblTbl15Score.Text = Correct & "/" & Total
                 lblTbl15Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank15") = 2 Then
@@ -412,8 +412,8 @@ Partial Public Class frmReportCard
                 '   TABLE  16  RETIRE 1
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank16Total"), Int16)
-                Correct = CType(rdr("tblBank16Correct"), Int16)
+                Total = rdr("tblBank16Total")
+                Correct = rdr("tblBank16Correct")
                 lblTbl16Score.Text = Correct & "/" & Total
                 lblTbl16Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank16") = 2 Then
@@ -433,8 +433,8 @@ Partial Public Class frmReportCard
                 '   TABLE  17  RETIRE 2
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank17Total"), Int16)
-                Correct = CType(rdr("tblBank17Correct"), Int16)
+                Total = rdr("tblBank17Total")
+                Correct = rdr("tblBank17Correct")
                 lblTbl17Score.Text = Correct & "/" & Total
                 lblTbl17Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank17") = 2 Then
@@ -454,8 +454,8 @@ Partial Public Class frmReportCard
                 '   TABLE  18  RETIRE 3
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank18Total"), Int16)
-                Correct = CType(rdr("tblBank18Correct"), Int16)
+                Total = rdr("tblBank18Total")
+                Correct = rdr("tblBank18Correct")
                 lblTbl18Score.Text = Correct & "/" & Total
                 lblTbl18Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank18") = 2 Then
@@ -475,8 +475,8 @@ Partial Public Class frmReportCard
                 '   TABLE  19  RETIRE 4
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank19Total"), Int16)
-                Correct = CType(rdr("tblBank19Correct"), Int16)
+                Total = rdr("tblBank19Total")
+                Correct = rdr("tblBank19Correct")
                 lblTbl19Score.Text = Correct & "/" & Total
                 lblTbl19Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank19") = 2 Then
@@ -502,8 +502,8 @@ Partial Public Class frmReportCard
                 '   TABLE  20  RISK 1
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank20Total"), Int16)
-                Correct = CType(rdr("tblBank20Correct"), Int16)
+                Total = rdr("tblBank20Total")
+                Correct = rdr("tblBank20Correct")
                 lblTbl20Score.Text = Correct & "/" & Total
                 lblTbl20Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank20") = 2 Then
@@ -523,8 +523,8 @@ Partial Public Class frmReportCard
                 '   TABLE  21  RISK 2
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank21Total"), Int16)
-                Correct = CType(rdr("tblBank21Correct"), Int16)
+                Total = rdr("tblBank21Total")
+                Correct = rdr("tblBank21Correct")
                 lblTbl21Score.Text = Correct & "/" & Total
                 lblTbl21Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank21") = 2 Then
@@ -544,8 +544,8 @@ Partial Public Class frmReportCard
                 '   TABLE  22  RISK 3
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank22Total"), Int16)
-                Correct = CType(rdr("tblBank22Correct"), Int16)
+                Total = rdr("tblBank22Total")
+                Correct = rdr("tblBank22Correct")
                 lblTbl22Score.Text = Correct & "/" & Total
                 lblTbl22Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank22") = 2 Then
@@ -565,8 +565,8 @@ Partial Public Class frmReportCard
                 '   TABLE  23  RISK 4
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank23Total"), Int16)
-                Correct = CType(rdr("tblBank23Correct"), Int16)
+                Total = rdr("tblBank23Total")
+                Correct = rdr("tblBank23Correct")
                 lblTbl23Score.Text = Correct & "/" & Total
                 lblTbl23Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank23") = 2 Then
@@ -592,8 +592,8 @@ Partial Public Class frmReportCard
                 '   TABLE  24  ESTATES 1
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank24Total"), Int16)
-                Correct = CType(rdr("tblBank24Correct"), Int16)
+                Total = rdr("tblBank24Total")
+                Correct = rdr("tblBank24Correct")
                 lblTbl24Score.Text = Correct & "/" & Total
                 lblTbl24Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank24") = 2 Then
@@ -613,8 +613,8 @@ Partial Public Class frmReportCard
                 '   TABLE  25  ESTATES 2
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank25Total"), Int16)
-                Correct = CType(rdr("tblBank25Correct"), Int16)
+                Total = rdr("tblBank25Total")
+                Correct = rdr("tblBank25Correct")
                 lblTbl25Score.Text = Correct & "/" & Total
                 lblTbl25Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank25") = 2 Then
@@ -634,8 +634,8 @@ Partial Public Class frmReportCard
                 '   TABLE  26  ESTATES 3
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank26Total"), Int16)
-                Correct = CType(rdr("tblBank26Correct"), Int16)
+                Total = rdr("tblBank26Total")
+                Correct = rdr("tblBank26Correct")
                 lblTbl26Score.Text = Correct & "/" & Total
                 lblTbl26Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank26") = 2 Then
@@ -655,8 +655,8 @@ Partial Public Class frmReportCard
                 '   TABLE  27  ESTATES 4
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank27Total"), Int16)
-                Correct = CType(rdr("tblBank27Correct"), Int16)
+                Total = rdr("tblBank27Total")
+                Correct = rdr("tblBank27Correct")
                 lblTbl27Score.Text = Correct & "/" & Total
                 lblTbl27Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank27") = 2 Then
@@ -676,8 +676,8 @@ Partial Public Class frmReportCard
                 '   TABLE  28  ESTATES 5
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank28Total"), Int16)
-                Correct = CType(rdr("tblBank28Correct"), Int16)
+                Total = rdr("tblBank28Total")
+                Correct = rdr("tblBank28Correct")
                 lblTbl28Score.Text = Correct & "/" & Total
                 lblTbl28Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank28") = 2 Then
@@ -703,8 +703,8 @@ Partial Public Class frmReportCard
                 '   TABLE  29  BUSINESS 1
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank29Total"), Int16)
-                Correct = CType(rdr("tblBank29Correct"), Int16)
+                Total = rdr("tblBank29Total")
+                Correct = rdr("tblBank29Correct")
                 lblTbl29Score.Text = Correct & "/" & Total
                 lblTbl29Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank29") = 2 Then
@@ -724,8 +724,8 @@ Partial Public Class frmReportCard
                 '   TABLE  30  BUSINESS 2
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank30Total"), Int16)
-                Correct = CType(rdr("tblBank30Correct"), Int16)
+                Total = rdr("tblBank30Total")
+                Correct = rdr("tblBank30Correct")
                 lblTbl30Score.Text = Correct & "/" & Total
                 lblTbl30Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank30") = 2 Then
@@ -745,8 +745,8 @@ Partial Public Class frmReportCard
                 '   TABLE  31  BUSINESS 3
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank31Total"), Int16)
-                Correct = CType(rdr("tblBank31Correct"), Int16)
+                Total = rdr("tblBank31Total")
+                Correct = rdr("tblBank31Correct")
                 lblTbl31Score.Text = Correct & "/" & Total
                 lblTbl31Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank31") = 2 Then
@@ -766,8 +766,8 @@ Partial Public Class frmReportCard
                 '   TABLE  32  BUSINESS 4
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank32Total"), Int16)
-                Correct = CType(rdr("tblBank32Correct"), Int16)
+                Total = rdr("tblBank32Total")
+                Correct = rdr("tblBank32Correct")
                 lblTbl32Score.Text = Correct & "/" & Total
                 lblTbl32Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank32") = 2 Then
@@ -793,8 +793,8 @@ Partial Public Class frmReportCard
                 '   TABLE  33  FINANCIAL 1
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank33Total"), Int16)
-                Correct = CType(rdr("tblBank33Correct"), Int16)
+                Total = rdr("tblBank33Total")
+                Correct = rdr("tblBank33Correct")
                 lblTbl33Score.Text = Correct & "/" & Total
                 lblTbl33Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank33") = 2 Then
@@ -814,8 +814,8 @@ Partial Public Class frmReportCard
                 '   TABLE  34  FINANCIAL 2
                 '*****************************
                 '*****************************
-                Total = CType(rdr("tblBank34Total"), Int16)
-                Correct = CType(rdr("tblBank34Correct"), Int16)
+                Total = rdr("tblBank34Total")
+                Correct = rdr("tblBank34Correct")
                 lblTbl34Score.Text = Correct & "/" & Total
                 lblTbl34Grade.Text = (Math.Round(Correct / Total, 2) * 100) & "%"
                 If rdr("tblBank34") = 2 Then
