@@ -50,7 +50,6 @@ Public Class clsDataTable
         ' Create new DataRow objects and add to DataTable.
         '
         row = table.NewRow()
-        row = table.NewRow()
         row("BankName") = "Galbelio's Collection of 1,000 Questions™"
         ' Every bank begins as "Locked".
         row("Status") = "Locked"

@@ -35,7 +35,7 @@ Public Class frmHint
 
                     ' Concepts must hold TX Text Control internal Unicode bytes; anything else
                     ' throws and is reported as GT057.
-                    buffer = (OleDRBank.Item("Concepts"))
+                    buffer = OleDRBank.Item("Concepts")
                     txHint.Load(buffer, TXTextControl.BinaryStreamType.InternalUnicodeFormat)
                 Else
                     txHint.Selection.Start = 0
@@ -44,7 +44,7 @@ Public Class frmHint
 
                     Dim buffer As Byte()
 
-                    buffer = (OleDRBank.Item("Concepts"))
+                    buffer = OleDRBank.Item("Concepts")
                     txHint.Load(buffer, TXTextControl.BinaryStreamType.InternalUnicodeFormat)
                 End If
 

@@ -47,8 +47,7 @@ Public Class frmShowPFP
             PdfPageView1.Focus()
 
             'Open the file from the assembly and the resource name
-            Dim strSource As String = modMain.PFPresName
-            Dim theStream As Stream = Me.GetType().Assembly.GetManifestResourceStream(strSource)
+            Dim theStream As Stream = Me.GetType().Assembly.GetManifestResourceStream(modMain.PFPresName)
 
 
             ' The print handlers use this copy. If opening fails, the GT069 report is shown and
