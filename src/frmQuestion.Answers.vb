@@ -489,11 +489,11 @@ Partial Public Class frmQuestion
                     cnDatabase.Open()
 
                     'First we save the user's temp solution as a mass array
-                    Dim bSolution() As Byte
+                    Dim bytSolution() As Byte
                     ' The written answer is stored as a byte array in TX Text Control's internal
                     ' Unicode format. Whatever reads [Solution] back must load it with that same
                     ' stream type.
-                    txUserSolution.Save(bSolution, BinaryStreamType.InternalUnicodeFormat)
+                    txUserSolution.Save(bytSolution, BinaryStreamType.InternalUnicodeFormat)
 
                     'We then record this in the bank record
                     Dim cmdUpdate As New OleDbCommand("", cnDatabase)
@@ -505,7 +505,7 @@ Partial Public Class frmQuestion
                         ' calls must stay in the same order as the @ placeholders in the
                         ' CommandText above: solution, the ten checks, then TotalMarks. Reordering
                         ' either side writes values into the wrong columns.
-                        cmdUpdate.Parameters.AddWithValue("@UserSolution", bSolution)
+                        cmdUpdate.Parameters.AddWithValue("@UserSolution", bytSolution)
                         ' Each criterion box is stored as 1 when checked and 0 when not, as a
                         ' 16-bit integer.
                         Dim bCheck01 As Int16
@@ -785,12 +785,12 @@ Partial Public Class frmQuestion
 
                     'Update the record in the database to have done = true
                     'First we save the user's temp solution as a mass array
-                    Dim bSolution() As Byte
-                    txUserSolution.Save(bSolution, BinaryStreamType.InternalUnicodeFormat)
+                    Dim bytSolution() As Byte
+                    txUserSolution.Save(bytSolution, BinaryStreamType.InternalUnicodeFormat)
                     ' Setting [Done] = True removes this question from the unanswered searches.
                     ' The confirmation above warns that the answer then cannot be changed.
                     cmdGetData.CommandText = "UPDATE " & strTableName & " Set [Solution]=@Solution, [Done]=True, [TimeElapsed]=" & TimeRemaining & " where [QuestionNumber] = " & CurrentQuestion
-                    cmdGetData.Parameters.AddWithValue("@Solution", bSolution)
+                    cmdGetData.Parameters.AddWithValue("@Solution", bytSolution)
                     cmdGetData.ExecuteNonQuery()
 
                     ' CurrentQuestion is not changed, so the LoadQuestion call below reloads the

@@ -7,12 +7,12 @@ Public Class frmShowPFP
     ''' <summary>
     ''' strFind holds the last search text, and an empty string means no search is active.
     ''' iCtrPageNumber is the zero-based page of the current results, and iCtrSearchResults indexes
-    ''' into strc.
+    ''' into colSearchResults.
     ''' </summary>
     Dim strFind As String = ""
     Dim iCtrPageNumber As Integer = 0
     Dim iCtrSearchResults As Integer = 0
-    Dim strc As PDFSearchTextResultCollection = Nothing
+    Dim colSearchResults As PDFSearchTextResultCollection = Nothing
 
     Private Sub mnuFileClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuFileClose.Click
         ' This only hides the form, so the document stays open and the form can be shown again.
@@ -211,30 +211,30 @@ Public Class frmShowPFP
             iCtrPageNumber = 0
             ' Search always restarts from the first page. The loop below treats Nothing from
             ' SearchText as "no match on this page" and moves forward one page at a time.
-            strc = PdfDocument1.Pages(iCtrPageNumber).SearchText(r)
+            colSearchResults = PdfDocument1.Pages(iCtrPageNumber).SearchText(r)
 
-            Do Until IsNothing(strc) = False
+            Do Until IsNothing(colSearchResults) = False
                 iCtrPageNumber = iCtrPageNumber + 1
 
                 ' When no page matches, the search state is cleared and Find Next is disabled, so
                 ' F3 does nothing until a new search succeeds.
                 If iCtrPageNumber >= PdfDocument1.Pages.Count Then
                     MessageBox.Show("Document does not contain specified text.")
-                    strc = Nothing
+                    colSearchResults = Nothing
                     mnuSearchFindNext.Enabled = False
                     strFind = ""
                     Exit Sub
                 Else
-                    strc = PdfDocument1.Pages(iCtrPageNumber).SearchText(r)
+                    colSearchResults = PdfDocument1.Pages(iCtrPageNumber).SearchText(r)
                 End If
             Loop
 
             ' The first match on the found page is shown. The page must be set before highlighting
             ' so the highlight lands on the visible page.
             iCtrSearchResults = 0
-            If IsNothing(strc) = False Then
+            If IsNothing(colSearchResults) = False Then
                 PdfPageView1.PageNumber = iCtrPageNumber
-                PdfPageView1.HighlightSearchResult(strc(iCtrSearchResults))
+                PdfPageView1.HighlightSearchResult(colSearchResults(iCtrSearchResults))
                 mnuSearchFindNext.Enabled = True
             End If
 
@@ -255,34 +255,34 @@ Public Class frmShowPFP
             ' The previous highlight is cleared before moving, so only one match is highlighted at
             ' a time.
             PdfPageView1.ClearSearch()
-            If IsNothing(strc) = False Then
+            If IsNothing(colSearchResults) = False Then
                 iCtrSearchResults = iCtrSearchResults + 1
 
                 ' When the current page's matches run out, the search continues on the following
                 ' pages only and never wraps back to the first page.
-                If iCtrSearchResults >= strc.Count Then
+                If iCtrSearchResults >= colSearchResults.Count Then
                     iCtrPageNumber = iCtrPageNumber + 1
 
                     If iCtrPageNumber < PdfDocument1.Pages.Count Then
-                        strc = PdfDocument1.Pages(iCtrPageNumber).SearchText(strFind)
+                        colSearchResults = PdfDocument1.Pages(iCtrPageNumber).SearchText(strFind)
 
-                        Do Until IsNothing(strc) = False
+                        Do Until IsNothing(colSearchResults) = False
                             iCtrPageNumber = iCtrPageNumber + 1
                             If iCtrPageNumber >= PdfDocument1.Pages.Count Then
                                 MessageBox.Show("Search has reached the end of document.")
-                                strc = Nothing
+                                colSearchResults = Nothing
                                 mnuSearchFindNext.Enabled = False
                                 strFind = ""
                                 Exit Sub
                             Else
-                                strc = PdfDocument1.Pages(iCtrPageNumber).SearchText(strFind)
+                                colSearchResults = PdfDocument1.Pages(iCtrPageNumber).SearchText(strFind)
                             End If
                         Loop
                     Else
                         MessageBox.Show("Search has reached the end of document.")
                         mnuSearchFindNext.Enabled = False
                         strFind = ""
-                        strc = Nothing
+                        colSearchResults = Nothing
                         Exit Sub
                     End If
 
@@ -291,8 +291,8 @@ Public Class frmShowPFP
                     End If
                     iCtrSearchResults = 0
                 End If
-                If IsNothing(strc) = False Then
-                    PdfPageView1.HighlightSearchResult(strc(iCtrSearchResults))
+                If IsNothing(colSearchResults) = False Then
+                    PdfPageView1.HighlightSearchResult(colSearchResults(iCtrSearchResults))
                     mnuSearchFindNext.Enabled = True
                 End If
             End If
