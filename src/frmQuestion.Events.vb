@@ -4,19 +4,6 @@ Imports System.IO
 Partial Public Class frmQuestion
     Inherits System.Windows.Forms.Form
 
-    'Indicates whether or not the form has been loaded.
-
-    'Indicates whether or not the form has been closed.
-
-
-    'Indicates whether or not the elapsed/remaining time should be reset.
-
-    'The score and total score for the examinee.
-
-    'Stores 1 if the Client Sit button was last clicked, 2 if Mark Key, 3 if Solution, 4 if Your Answer, and
-    'the scroll bar is reset if the last button was not clicked.
-
-
     'The timer is set to update every second, and either counts
     'down if this is a Timed Test, or up if it's used as a stopwatch.
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -226,7 +213,7 @@ Partial Public Class frmQuestion
         LoadQuestion()
     End Sub
 
-    'Handles the scrolling of the ustCoreDisplay user control because it contains three
+    'Handles the scrolling of Panel1 for the text controls, because they are
     'Windows-based RichTextBoxes that will not vertically scroll with the mouse scroll wheel on their own.
     Private Sub txUserSolution_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txUserSolution.MouseWheel
         ' AutoScrollPosition reads back as a negative offset but is set with a positive one, hence

@@ -13,6 +13,12 @@ Imports JalleLix.Net.modMain
 Partial Public Class frmQuestion
     Inherits System.Windows.Forms.Form
 
+    'Indicates whether or not the form has been loaded.
+    'Indicates whether or not the form has been closed.
+    'Indicates whether or not the elapsed/remaining time should be reset.
+    'The score and total score for the examinee.
+    'Stores 1 if the Client Sit button was last clicked, 2 if Mark Key, 3 if Solution, 4 if Your Answer, and
+    'the scroll bar is reset if the last button was not clicked.
     ''' <summary>
     ''' These values belong to one form instance and start over each time a new frmQuestion is
     ''' created. Only bResetTime starts True.
